@@ -1,0 +1,4 @@
+Partial Public Class frmLead_Manager
+    Inherits System.Windows.Forms.Form
+
+End Class
