@@ -1,0 +1,26 @@
+#!/usr/bin/env bash
+# Installs what PRIDARIO needs on a Debian machine, builds it, and then
+#   bash run.sh test    runs the tests
+#   bash run.sh start   starts the program
+set -e
+cd "$(dirname "$0")"
+packages="mono-complete libmono-sqlite4.0-cil xvfb xauth"
+dpkg -s $packages >/dev/null 2>&1 || { apt-get update && apt-get install -y $packages; }
+export LANG=en_US.UTF-8 MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+
+case "${1:-test}" in
+  test)
+    set -o pipefail
+    xvfb-run -a dotnet test tests/PRIDARIO.Tests 2>&1 | tee /tmp/pridario-test.log
+    # The closing line in the form "N passed, N failed".
+    grep -oE 'Failed: +[0-9]+, Passed: +[0-9]+' /tmp/pridario-test.log | tail -1 |
+      awk '{gsub(",", ""); print $4 " passed, " $2 " failed"}'
+    ;;
+  start)
+    dotnet build src/PRIDARIO.vbproj
+    if [ -z "$DISPLAY" ]; then
+      exec xvfb-run -a mono src/bin/Debug/net48/PRIDARIO.exe
+    fi
+    exec mono src/bin/Debug/net48/PRIDARIO.exe
+    ;;
+esac
