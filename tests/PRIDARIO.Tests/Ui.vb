@@ -1,0 +1,94 @@
+Imports System.Threading
+Imports System.Windows.Forms
+
+''' <summary>
+''' Runs test steps on one WinForms thread, as the program runs, and answers the modal dialogs
+''' (message boxes and ShowDialog forms) that the steps open, in the order they are queued.
+''' </summary>
+Module Ui
+    Private host As Control
+    Private ReadOnly answers As New Queue(Of Action(Of Form))
+    Private ReadOnly answered As New List(Of Form)
+    ''' <summary>The captions of the dialogs answered so far, and of any that no answer was queued for.</summary>
+    Public ReadOnly Dialogs As New List(Of String)
+    Public ReadOnly Unexpected As New List(Of String)
+
+    Private Sub Start()
+        If host IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        Dim thread As New Thread(
+            Sub()
+                host = New Control()
+                Dim handle = host.Handle
+                Dim poll As New System.Windows.Forms.Timer() With {.Interval = 50}
+                AddHandler poll.Tick, AddressOf AnswerOpenDialog
+                poll.Start()
+                ready.Set()
+                Application.Run()
+            End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Sub AnswerOpenDialog(sender As Object, e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If form.Modal AndAlso form.Visible AndAlso Not answered.Contains(form) Then
+                answered.Add(form)
+                Dialogs.Add(form.Text)
+                If answers.Count > 0 Then
+                    answers.Dequeue()(form)
+                Else
+                    Unexpected.Add(form.Text)
+                    form.DialogResult = DialogResult.Cancel
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Queues the answer to the next dialog: a button's result, or steps on the form.</summary>
+    Sub Answer(result As DialogResult)
+        answers.Enqueue(Sub(f) f.DialogResult = result)
+    End Sub
+
+    Sub Answer(steps As Action(Of Form))
+        answers.Enqueue(steps)
+    End Sub
+
+    ''' <summary>Runs the steps on the WinForms thread, fails on an error or an unanswered dialog.</summary>
+    Sub Run(steps As Action)
+        Start()
+        Dim failure As Exception = Nothing
+        Dim done = host.BeginInvoke(CType(Sub()
+                                              Try
+                                                  steps()
+                                                  Application.DoEvents()
+                                              Catch ex As Exception
+                                                  failure = ex
+                                              End Try
+                                          End Sub, MethodInvoker))
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI steps did not finish.")
+        If failure IsNot Nothing Then Throw New Exception("UI step failed", failure)
+        Assert.Empty(Unexpected)
+        Assert.Empty(answers)
+    End Sub
+
+    ''' <summary>A new program run: fresh edb.sdf, no open forms, no default form instances.</summary>
+    Sub NewRun()
+        FreshCopy()
+        answers.Clear()
+        Run(Sub()
+                For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    form.Dispose()
+                Next
+                Dim forms = PRIDARIO.My.MyProject.Forms
+                For Each formProperty In forms.GetType().GetProperties()
+                    If GetType(Form).IsAssignableFrom(formProperty.PropertyType) Then formProperty.SetValue(forms, Nothing, Nothing)
+                Next
+            End Sub)
+        answered.Clear()
+        Dialogs.Clear()
+        Unexpected.Clear()
+    End Sub
+End Module
