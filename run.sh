@@ -4,8 +4,10 @@
 #   bash run.sh start   starts the program
 set -e
 cd "$(dirname "$0")"
-packages="mono-complete libmono-sqlite4.0-cil xvfb xauth"
+packages="mono-complete libmono-sqlite4.0-cil libasound2 xvfb xauth xdg-utils"
 dpkg -s $packages >/dev/null 2>&1 || { apt-get update && apt-get install -y $packages; }
+# The sound card stand-in: ALSA's default device writes to a file (stubs/alsa).
+export ALSA_CONFIG_PATH=/usr/share/alsa/alsa.conf:$PWD/stubs/alsa/asound.conf
 export LANG=en_US.UTF-8 MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 
 case "${1:-test}" in

@@ -90,7 +90,7 @@ Public Class frmCalendarEntry
             '   Prepopulate Calendar Info
             '       Default reminder Due Date to 1 hour in the future
             '       Exclude seconds
-            DateTimePickerDate.Text = FixDateFormat(DateAdd(DateInterval.Hour, 1, Now).ToString)
+            DateTimePickerDate.Value = FixDateFormat(DateAdd(DateInterval.Hour, 1, Now).ToString)
 
             '   Prepopulate Calendar Info
             CheckBoxNotify.Enabled = True
@@ -157,7 +157,7 @@ Public Class frmCalendarEntry
         ' This fires DateTimePickerDate_ValueChanged, which refreshes dateDue and enables or
         ' disables the reminder controls. ChangeNotifyDateTime does nothing yet because
         ' blnFormLoaded is still False, so the stored reminder values read below are kept.
-        DateTimePickerDate.Text = dateDue
+        DateTimePickerDate.Value = dateDue
 
         '   Assign Title
         tbTitle.Text = frmLead_Manager.EdbDataSet.calendar.Item(Findex).caltitle

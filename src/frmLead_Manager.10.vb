@@ -126,7 +126,7 @@ Partial Public Class frmLead_Manager
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
             ' check file and send back file
-            If Strings.Right(OpenFileDialog1.FileName, 4) = ".bridedor" Then
+            If Strings.Right(OpenFileDialog1.FileName, 9) = ".bridedor" Then
                 ' copy the file name/path to the data store
                 strFileToRestore = OpenFileDialog1.FileName
 
@@ -179,7 +179,7 @@ Partial Public Class frmLead_Manager
                     rowLeadsNew.title = Replace(arrDataLeadsCurrent(0), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
                     ' Line breaks inside a field are stored as the token {CRLF}, because real
                     ' CRLFs separate rows. For example, "Line1{CRLF}Line2" is restored as two
-                    ' lines. Only title, desc and leadnotes are converted back.
+                    ' lines. Only title, desc, leadnotes and caldetails are converted back.
                     rowLeadsNew.desc = Replace(arrDataLeadsCurrent(1), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
                     rowLeadsNew.jobwebsite = arrDataLeadsCurrent(2)
                     ' These fields are copied as they are, so any {CRLF} token in them stays
@@ -256,7 +256,7 @@ Partial Public Class frmLead_Manager
                     rowCalendarNew.caldateremind = arrDataCalendarCurrent(2)
                     rowCalendarNew.calremind = arrDataCalendarCurrent(3)
                     rowCalendarNew.caltitle = arrDataCalendarCurrent(4)
-                    rowCalendarNew.caldetails = arrDataCalendarCurrent(5)
+                    rowCalendarNew.caldetails = Replace(arrDataCalendarCurrent(5), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
                     rowCalendarNew.calleadlink = arrDataCalendarCurrent(6)
                     rowCalendarNew.calremindnum = arrDataCalendarCurrent(7)
                     rowCalendarNew.calremindtnumtype = arrDataCalendarCurrent(8)
@@ -318,6 +318,52 @@ Partial Public Class frmLead_Manager
         ' change the cursor back to the default cursor
         Me.Cursor = Cursors.Arrow
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes every lead, calendar entry and job site to a backup file in the format that
+    ''' mnuDatabaseRestore_Click reads: three sections joined by "[***]", one CRLF-terminated row per
+    ''' line, fields joined by "[**]" in the order Restore assigns them.
+    ''' </summary>
+    Private Sub mnuDatabaseBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatabaseBackUp.Click
+        Const strSeperatorData As String = "[***]"
+        Const strSeperatorLeads As String = "[**]"
+
+        SaveFileDialog1.Title = strWindowTitle & " - Back Up Data to Backup File"
+        SaveFileDialog1.Filter = "Job Lead Organizer Backup Files (*.bridedor)|*.bridedor"
+        SaveFileDialog1.FileName = ""
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
+
+        RefreshAllData()
+        Dim sbBackup As New System.Text.StringBuilder
+
+        ' Line breaks inside title, desc, leadnotes and caldetails are written as {CRLF}, because
+        ' real CRLFs end the rows.
+        For Each rowLead As edbDataSet.leadsRow In EdbDataSet.leads
+            sbBackup.Append(Join(New String() {Replace(rowLead.title, vbCrLf, "{CRLF}"), Replace(rowLead.desc, vbCrLf, "{CRLF}"), _
+                rowLead.jobwebsite, rowLead.orgname, rowLead.orgaddress1, rowLead.orgaddress2, rowLead.orgcity, rowLead.orgstate, _
+                rowLead.orgzip, rowLead.orgcountry, rowLead.contactname, rowLead.contacttitle, rowLead.contactemail, _
+                rowLead.contactphone, rowLead.contactphoneext, rowLead.contactfax, rowLead.contactfaxext, rowLead.orgwebsite, _
+                Replace(rowLead.leadnotes, vbCrLf, "{CRLF}"), rowLead.status, rowLead.resumepath, rowLead.coverpath, _
+                rowLead.dateadded, rowLead.datemodified, rowLead.recommendpath, rowLead.referencepath}, strSeperatorLeads) & vbCrLf)
+        Next
+        sbBackup.Append(strSeperatorData)
+
+        For Each rowCalendar As edbDataSet.calendarRow In EdbDataSet.calendar
+            sbBackup.Append(Join(New String() {rowCalendar.caltype, rowCalendar.caldatedue, rowCalendar.caldateremind, _
+                rowCalendar.calremind, rowCalendar.caltitle, Replace(rowCalendar.caldetails, vbCrLf, "{CRLF}"), rowCalendar.calleadlink, _
+                rowCalendar.calremindnum, rowCalendar.calremindtnumtype}, strSeperatorLeads) & vbCrLf)
+        Next
+        sbBackup.Append(strSeperatorData)
+
+        For Each rowWebsite As edbDataSet.jobwebsitesRow In EdbDataSet.jobwebsites
+            sbBackup.Append(Join(New String() {rowWebsite.sitename, rowWebsite.siteurl, rowWebsite.sitedefault, _
+                rowWebsite.siteenabled}, strSeperatorLeads) & vbCrLf)
+        Next
+
+        My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, sbBackup.ToString, False)
     End Sub
 
 #End Region

@@ -144,9 +144,9 @@ Partial Public Class frmLead_Manager
                             lvEvents.Items(intEventItem).ForeColor = System.Drawing.Color.DarkBlue
                             lvEvents.Items.Item(intEventItem).Font = New Font(lvEvents.Items.Item(intEventItem).Font, FontStyle.Bold)
                         End If
+                        lvEvents.Items(intEventItem).SubItems.Add(dr.calid)   'add the hidden calid column data to each event item
+                        intEventItem += 1
                     End If
-                    lvEvents.Items(intEventItem).SubItems.Add(dr.calid)   'add the hidden calid column data to each event item
-                    intEventItem += 1
                 Else   'TODO type
                     'ask if we are processing TODO sortview list
                     If blnSortToDo = True Then

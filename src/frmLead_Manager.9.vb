@@ -184,14 +184,14 @@ Partial Public Class frmLead_Manager
 #End Region
 
     Private Sub btnCreateNewLead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-            Handles btnNew.Click
+            Handles btnNew.Click, mnuFileCreateNewLead.Click
 
         CreateNewLead()
 
     End Sub
 
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-            Handles btnView.Click
+            Handles btnView.Click, mnuViewLeadDetails.Click
 
         ViewJobLeadDetail()
 
@@ -222,7 +222,7 @@ Partial Public Class frmLead_Manager
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-            Handles btnExit.Click
+            Handles btnExit.Click, mnuFileExit.Click
 
         Me.Close()
 
@@ -607,7 +607,7 @@ Partial Public Class frmLead_Manager
 #Region "Calendar TAB New, View, Delete, Print"
 
     '############## From Calendar TAB #####################################
-    Private Sub btnNewCalendarItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCalendarEntry.Click
+    Private Sub btnNewCalendarItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCalendarEntry.Click, mnuFileNewCalendarEntry.Click
         blnNewCalendarEntry = True
 
         frmCalendarEntry.Show()
@@ -657,7 +657,7 @@ Partial Public Class frmLead_Manager
 
     End Sub
 
-    Private Sub btnBackToJobLeads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackToJobLeads.Click
+    Private Sub btnBackToJobLeads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackToJobLeads.Click, mnuViewJobLeads.Click
 
         TabControl1.SelectedTab = tabLeads
 
@@ -696,7 +696,7 @@ Partial Public Class frmLead_Manager
 
     End Sub
 
-    Private Sub lvEvents_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles lvEvents.ItemSelectionChanged
+    Private Sub lvEvents_ItemSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles lvEvents.ItemSelectionChanged, lvToDo.ItemSelectionChanged
 
         ' Edit and Delete stay on while either lvEvents or lvToDo has a selection.
         If lvEvents.SelectedItems.Count = 0 And lvToDo.SelectedItems.Count = 0 Then
@@ -730,19 +730,19 @@ Partial Public Class frmLead_Manager
 
     End Sub
 
-    Private Sub lvEvents_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lvEvents.ColumnClick
+    Private Sub lvEvents_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lvEvents.ColumnClick, lvToDo.ColumnClick
 
-        ' A click on an event column re-sorts only the events list. The to-do sort is left off for
-        ' this refresh.
-        blnSortEvent = True
-        blnSortToDo = False
-        Dim colHeader As ColumnHeader = lvEvents.Columns(e.Column)
+        ' A column click re-sorts only the list that was clicked. The other list's sort is left
+        ' off for this refresh.
+        blnSortEvent = sender Is lvEvents
+        blnSortToDo = sender Is lvToDo
+        Dim colHeader As ColumnHeader = sender.Columns(e.Column)
         Dim colText As String = ""
 
         colText = Mid(colHeader.ToString, 21)
 
         Select Case colText
-            Case "Calendar Events"
+            Case "Calendar Events", "To-Do List Items"
                 EventSort = "SortByEventName"
                 ' As in the lead list, the other flags reset to True, so the first click on a new
                 ' column takes the True branch.
@@ -757,7 +757,7 @@ Partial Public Class frmLead_Manager
                     blnSortCalReminderDateAscending = True
                     blnSortCalAscending = False 'ASC
                 End If
-            Case "Event Date"
+            Case "Event Date", "Date Due"
                 EventSort = "SortByDueDate"
                 If blnSortCalDateAscending = True Then
                     blnSortCalTitleAscending = True
@@ -791,5 +791,79 @@ Partial Public Class frmLead_Manager
 
 #End Region
 
+#Region "Job Lead Calendar To-Do List"
+
+    Private Sub lvToDo_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvToDo.DoubleClick
+
+        If lvToDo.SelectedItems.Count > 0 Then
+            btnEditCalendarEntry.PerformClick()
+        End If
+
+    End Sub
+
+    Private Sub lvToDo_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvToDo.MouseCaptureChanged
+
+        ' As with lvEvents, a selection is kept in only one of the two lists.
+        lvEvents.SelectedItems.Clear()
+
+    End Sub
+
+    Private Sub lvToDo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+            Handles lvToDo.SelectedIndexChanged
+
+        If lvToDo.SelectedItems.Count > 0 Then
+            ' lvToDo keeps the calid in SubItems(3).
+            intselectedCalendarItem = Int32.Parse(lvToDo.FocusedItem.SubItems(3).Text) '0-based column index = 3
+
+            lvEvents.SelectedItems.Clear()
+        End If
+
+    End Sub
+
+    Private Sub MonthCalendar_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonthCalendar.MouseCaptureChanged
+
+        ' Picking a date lists that date's entries. Setting the view rebuilds the lists through
+        ' comboCalendarView_SelectedIndexChanged; when it is already set they are rebuilt here.
+        If comboCalendarView.Text = "Selected Date" Then
+            blnSortEvent = True
+            blnSortToDo = True
+            UpdateCalendarEntries()
+        Else
+            comboCalendarView.Text = "Selected Date"
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Menu Items"
+
+    Private Sub mnuViewCalendar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewCalendar.Click
+
+        TabControl1.SelectedTab = tabCalendar
+
+    End Sub
+
+    Private Sub mnuFilePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFilePrint.Click
+
+        ' Prints what the current tab holds.
+        If TabControl1.SelectedTab Is tabLeads Then
+            PrintAllJobLeads()
+        ElseIf TabControl1.SelectedTab Is tabDetails Then
+            PrintLead()
+        Else
+            frmPrintCalendarEntries.ShowDialog()
+        End If
+
+    End Sub
+
+    Private Sub mnuEditPreferencesAudibleReminders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditPreferencesAudibleReminders.Click
+
+        ' CheckOnClick has already toggled the check; frmReminder.PlayAudio reads the flag.
+        blnAudibleReminders = mnuEditPreferencesAudibleReminders.Checked
+
+    End Sub
+
+#End Region
 
 End Class

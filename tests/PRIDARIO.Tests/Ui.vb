@@ -12,6 +12,7 @@ Module Ui
     ''' <summary>The captions of the dialogs answered so far, and of any that no answer was queued for.</summary>
     Public ReadOnly Dialogs As New List(Of String)
     Public ReadOnly Unexpected As New List(Of String)
+    Private ReadOnly errors As New List(Of Exception)
 
     Private Sub Start()
         If host IsNot Nothing Then Return
@@ -22,6 +23,7 @@ Module Ui
                 Dim handle = host.Handle
                 Dim poll As New System.Windows.Forms.Timer() With {.Interval = 50}
                 AddHandler poll.Tick, AddressOf AnswerOpenDialog
+                AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
                 poll.Start()
                 ready.Set()
                 Application.Run()
@@ -56,6 +58,24 @@ Module Ui
         answers.Enqueue(steps)
     End Sub
 
+    ''' <summary>Queues the answer to a file dialog: types the path and clicks Open or Save.</summary>
+    Sub AnswerFile(path As String)
+        answers.Enqueue(Sub(f)
+                            Dim all As New List(Of Control)
+                            Dim pending As New Queue(Of Control)
+                            pending.Enqueue(f)
+                            While pending.Count > 0
+                                Dim control = pending.Dequeue()
+                                all.Add(control)
+                                For Each child As Control In control.Controls
+                                    pending.Enqueue(child)
+                                Next
+                            End While
+                            all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                            all.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                        End Sub)
+    End Sub
+
     ''' <summary>Runs the steps on the WinForms thread, fails on an error or an unanswered dialog.</summary>
     Sub Run(steps As Action)
         Start()
@@ -69,6 +89,8 @@ Module Ui
                                               End Try
                                           End Sub, MethodInvoker))
         If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI steps did not finish.")
+        If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
+        errors.Clear()
         If failure IsNot Nothing Then Throw New Exception("UI step failed", failure)
         Assert.Empty(Unexpected)
         Assert.Empty(answers)
@@ -78,6 +100,7 @@ Module Ui
     Sub NewRun()
         FreshCopy()
         answers.Clear()
+        errors.Clear()
         Run(Sub()
                 For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     form.Dispose()
