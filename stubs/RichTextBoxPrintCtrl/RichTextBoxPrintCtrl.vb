@@ -1,6 +1,6 @@
 ' Stand-in for the RichTextBoxPrintCtrl control: a RichTextBox that prints its text page by page.
 ' The original has the rich edit control render into the printer; this one draws the plain text
-' in the control's font and colour with System.Drawing.
+' in the control's font and colour with System.Drawing, wrapping lines at spaces.
 Namespace RichTextBoxPrint.vb.RichTextBoxPrintCtrl
 
     Public Class RichTextBoxPrintCtrl
@@ -11,18 +11,34 @@ Namespace RichTextBoxPrint.vb.RichTextBoxPrintCtrl
         ''' the first character that did not fit, which is charTo when all of it did.
         ''' </summary>
         Public Function Print(ByVal charFrom As Integer, ByVal charTo As Integer, ByVal e As PrintPageEventArgs) As Integer
-            Dim text As String = Me.Text.Substring(charFrom, charTo - charFrom)
-            Dim bounds As RectangleF = e.MarginBounds
+            ' The page is laid out and drawn in points; MarginBounds is in hundredths of an inch.
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            Dim margins As Rectangle = e.MarginBounds
+            Dim bounds As New RectangleF(margins.X * 0.72F, margins.Y * 0.72F, margins.Width * 0.72F, margins.Height * 0.72F)
+            Dim lineHeight As Single = e.Graphics.MeasureString("Ag", Font).Height
             Dim format As New StringFormat(StringFormat.GenericTypographic)
-            format.Trimming = StringTrimming.Word
-            format.FormatFlags = format.FormatFlags Or StringFormatFlags.LineLimit
-            Dim fitted As Integer
-            Dim lines As Integer
-            e.Graphics.MeasureString(text, Font, bounds.Size, format, fitted, lines)
+            format.SetTabStops(0, New Single() {36})
+            Dim position As Integer = charFrom
+            Dim y As Single = bounds.Top
+
             Using brush As New SolidBrush(ForeColor)
-                e.Graphics.DrawString(text.Substring(0, fitted), Font, brush, bounds, format)
+                Do While position < charTo AndAlso y + lineHeight <= bounds.Bottom
+                    ' A line runs to the next line break, shortened at a space while it is too wide.
+                    Dim lineEnd As Integer = Text.IndexOf(ControlChars.Lf, position, charTo - position)
+                    If lineEnd < 0 Then lineEnd = charTo
+                    Dim length As Integer = lineEnd - position
+                    Do While length > 1 AndAlso e.Graphics.MeasureString(Text.Substring(position, length), Font, PointF.Empty, format).Width > bounds.Width
+                        Dim space As Integer = Text.LastIndexOf(" "c, position + length - 2, length - 1)
+                        length = If(space > position, space - position + 1, length - 1)
+                    Loop
+
+                    e.Graphics.DrawString(Text.Substring(position, length).TrimEnd(ControlChars.Cr), Font, brush, bounds.Left, y, format)
+                    position += length
+                    If position = lineEnd AndAlso position < charTo Then position += 1
+                    y += lineHeight
+                Loop
             End Using
-            Return charFrom + fitted
+            Return position
         End Function
     End Class
 

@@ -79,6 +79,8 @@ Module Ui
     ''' <summary>Runs the steps on the WinForms thread, fails on an error or an unanswered dialog.</summary>
     Sub Run(steps As Action)
         Start()
+        ' A modal form is hidden, not disposed, when it closes, so it may be shown again.
+        answered.Clear()
         Dim failure As Exception = Nothing
         Dim done = host.BeginInvoke(CType(Sub()
                                               Try
@@ -88,7 +90,12 @@ Module Ui
                                                   failure = ex
                                               End Try
                                           End Sub, MethodInvoker))
-        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The UI steps did not finish.")
+        If Not done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then
+            Dim stack As String = "(the WinForms thread does not answer)"
+            Dim where = host.BeginInvoke(CType(Sub() stack = Environment.StackTrace, MethodInvoker))
+            where.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(5))
+            Throw New TimeoutException("The UI steps did not finish; dialogs: " & String.Join(", ", Dialogs) & vbLf & String.Join(vbLf, errors) & vbLf & stack)
+        End If
         If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
         errors.Clear()
         If failure IsNot Nothing Then Throw New Exception("UI step failed", failure)
