@@ -19,6 +19,7 @@ Public Class MenuAndCalendarTests
         Manager.EdbDataSet.leads.AddleadsRow(row)
         Manager.LeadsTableAdapter.Update(Manager.EdbDataSet)
         Manager.RefreshAllData()
+        Manager.Build_lvMain(Manager.strView)
         Return Manager.EdbDataSet.leads.Compute("MAX(id)", "")
     End Function
 
@@ -88,7 +89,6 @@ Public Class MenuAndCalendarTests
         LeadManagerTests.StartLeadManager()
         Run(Sub()
                 AddLead("Engineer")
-                Manager.Build_lvMain(Manager.strView)
                 Manager.mnuViewCalendar.PerformClick()
                 Assert.Same(Manager.tabCalendar, Manager.TabControl1.SelectedTab)
                 Manager.mnuViewJobLeads.PerformClick()

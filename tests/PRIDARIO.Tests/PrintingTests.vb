@@ -37,7 +37,6 @@ Public Class PrintingTests
     End Function
 
     Private Shared Sub ShowLead(index As Integer)
-        Manager.Build_lvMain(Manager.strView)
         Manager.lvMain.Items(index).Focused = True
         Manager.lvMain.Items(index).Selected = True
         Manager.btnView.PerformClick()
@@ -70,7 +69,6 @@ Public Class PrintingTests
         Run(Sub()
                 MenuAndCalendarTests.AddLead("First Lead")
                 MenuAndCalendarTests.AddLead("Second Lead")
-                Manager.Build_lvMain(Manager.strView)
                 Manager.mnuFilePrint.PerformClick()
             End Sub)
         Dim jobs = Printed(2)

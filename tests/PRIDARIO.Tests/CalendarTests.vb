@@ -1,0 +1,100 @@
+Imports System.Windows.Forms
+
+Public Class CalendarTests
+
+    Private Shared ReadOnly Property Manager As frmLead_Manager
+        Get
+            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Entry As frmCalendarEntry
+        Get
+            Return PRIDARIO.My.MyProject.Forms.frmCalendarEntry
+        End Get
+    End Property
+
+    Private Shared Function Saved() As edbDataSet.calendarDataTable
+        Return New calendarTableAdapter().GetData()
+    End Function
+
+    Private Shared Sub SelectItem(list As ListView, text As String)
+        Dim item = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
+        item.Focused = True
+        item.Selected = True
+    End Sub
+
+    <Fact>
+    Public Sub CalendarEntriesAreAddedEditedAndDeleted()
+        LeadManagerTests.StartLeadManager()
+        Dim due = Now.Date.AddDays(2).AddHours(10)
+        Dim leadId As Integer
+        Answer(DialogResult.OK) ' no title
+        Answer(DialogResult.OK) ' no description
+        Run(Sub()
+                leadId = MenuAndCalendarTests.AddLead("Engineer")
+                Manager.mnuViewCalendar.PerformClick()
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                Manager.btnNewCalendarEntry.PerformClick()
+                Entry.RadioEvent.Checked = True
+                Entry.DateTimePickerDate.Value = due
+                Entry.btnSave.PerformClick()
+                Entry.tbTitle.Text = "Interview"
+                Entry.btnSave.PerformClick()
+                Entry.tbDetails.Text = "Room 4"
+                Entry.CheckBoxNotify.Checked = True
+                Entry.RadioHours.Checked = True
+                Entry.CheckBoxLink.Checked = True
+                Entry.ComboBoxJobLeadTitle.SelectedIndex = 0
+                Entry.btnSave.PerformClick()
+
+                Manager.btnNewCalendarEntry.PerformClick()
+                Entry.RadioToDo.Checked = True
+                Entry.DateTimePickerDate.Value = due.AddDays(1)
+                Entry.tbTitle.Text = "Send thanks"
+                Entry.tbDetails.Text = "By mail"
+                Entry.CheckBoxNotify.Checked = False
+                Entry.btnSave.PerformClick()
+                Assert.Equal(1, Manager.lvEvents.Items.Count)
+                Assert.Equal(1, Manager.lvToDo.Items.Count)
+            End Sub)
+        Assert.Contains("Missing Title", Dialogs(0))
+        Dim interview = Saved().Single(Function(r) r.caltitle = "Interview")
+        Assert.Equal(CByte(1), interview.caltype)
+        Assert.Equal(due, interview.caldatedue)
+        Assert.Equal(CByte(1), interview.calremind)
+        Assert.Equal(due.AddHours(-1), interview.caldateremind)
+        Assert.Equal(leadId, interview.calleadlink)
+        Dim thanks = Saved().Single(Function(r) r.caltitle = "Send thanks")
+        Assert.Equal(CByte(0), thanks.caltype)
+        Assert.Equal(CByte(0), thanks.calremind)
+        Assert.Equal(New Date(9000, 12, 31), thanks.caldateremind)
+        Assert.Equal(-1, thanks.calleadlink)
+
+        Answer(DialogResult.Yes) ' delete from the dialog
+        Answer(DialogResult.Yes) ' delete from the Calendar tab
+        Run(Sub()
+                Manager.mnuViewJobLeads.PerformClick()
+                Manager.lvMain.Items(0).Focused = True
+                Manager.lvMain.Items(0).Selected = True
+                Manager.btnView.PerformClick()
+                Assert.Equal("Interview", Manager.lvCalItem.Items.Cast(Of ListViewItem)().Single().Text)
+
+                Manager.mnuViewCalendar.PerformClick()
+                SelectItem(Manager.lvToDo, "Send thanks")
+                Manager.btnEditCalendarEntry.PerformClick()
+                Assert.Equal("By mail", Entry.tbDetails.Text)
+                Entry.tbTitle.Text = "Send thank-you note"
+                Entry.btnSave.PerformClick()
+
+                SelectItem(Manager.lvEvents, "Interview")
+                Manager.btnEditCalendarEntry.PerformClick()
+                Entry.btnDelete.PerformClick()
+
+                SelectItem(Manager.lvToDo, "Send thank-you note")
+                Assert.Equal(1, Saved().Count)
+                Manager.btnDeleteCalendarEntry.PerformClick()
+            End Sub)
+        Assert.Equal(0, Saved().Count)
+    End Sub
+End Class
