@@ -4,7 +4,7 @@
 #   bash run.sh start   starts the program
 set -e
 cd "$(dirname "$0")"
-packages="mono-complete libmono-sqlite4.0-cil libasound2 xvfb xauth xdg-utils cups printer-driver-cups-pdf poppler-utils"
+packages="mono-complete libmono-sqlite4.0-cil libasound2 xvfb xauth xdotool xdg-utils cups printer-driver-cups-pdf poppler-utils"
 dpkg -s $packages >/dev/null 2>&1 || { apt-get update && apt-get install -y $packages; }
 # The printer stand-in: CUPS with a PDF printer as the default, when there is none; each print
 # job lands as a PDF in $HOME/PDF.

@@ -97,4 +97,56 @@ Public Class CalendarTests
             End Sub)
         Assert.Equal(0, Saved().Count)
     End Sub
+    Private Shared Function Titles(list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+    Friend Shared Sub ClickColumn(list As ListView, column As Integer)
+        GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {New ColumnClickEventArgs(column)})
+    End Sub
+
+    <Fact>
+    Public Sub CalendarViewsListTheirWindowAndColumnsSort()
+        LeadManagerTests.StartLeadManager()
+        Dim today = Now.Date
+        ' Titles run against the due dates, so a title sort is the date order reversed.
+        Dim entries As New Dictionary(Of Integer, String) From {
+            {-1, "F yesterday"}, {0, "E today"}, {5, "D in 5 days"}, {10, "C in 10 days"}, {20, "B in 20 days"}, {40, "A in 40 days"}}
+        Run(Sub()
+                For Each dated In entries
+                    MenuAndCalendarTests.AddCalendarEntry(1, dated.Value, today.AddDays(dated.Key).AddHours(12), New Date(9000, 12, 31), 0, -1)
+                Next
+                MenuAndCalendarTests.AddCalendarEntry(0, "Zeta task", today.AddDays(2), New Date(9000, 12, 31), 0, -1)
+                MenuAndCalendarTests.AddCalendarEntry(0, "Alpha task", today.AddDays(3), New Date(9000, 12, 31), 0, -1)
+                Manager.mnuViewCalendar.PerformClick()
+                Dim byDate = entries.Values.ToArray()
+                Dim expected As New Dictionary(Of String, String()) From {
+                    {"Today", byDate.Skip(1).Take(1).ToArray()},
+                    {"Next 7 Days", byDate.Skip(1).Take(2).ToArray()},
+                    {"Next 14 Days", byDate.Skip(1).Take(3).ToArray()},
+                    {"Next 30 Days", byDate.Skip(1).Take(4).ToArray()},
+                    {"All Calendar Entries", byDate}}
+                For Each view In expected
+                    Manager.comboCalendarView.Text = view.Key
+                    Assert.Equal(view.Value, Titles(Manager.lvEvents))
+                Next
+
+                ' Picking a date on the month calendar lists that date's entries.
+                Manager.MonthCalendar.SetDate(today.AddDays(10))
+                Manager.MonthCalendar.Capture = True
+                Manager.MonthCalendar.Capture = False
+                Assert.Equal("Selected Date", Manager.comboCalendarView.Text)
+                Assert.Equal({"C in 10 days"}, Titles(Manager.lvEvents))
+
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                Assert.Equal({"Zeta task", "Alpha task"}, Titles(Manager.lvToDo))
+                ClickColumn(Manager.lvEvents, 0)
+                Assert.Equal(byDate.Reverse(), Titles(Manager.lvEvents))
+                ClickColumn(Manager.lvEvents, 0)
+                Assert.Equal(byDate, Titles(Manager.lvEvents))
+                ClickColumn(Manager.lvToDo, 0)
+                Assert.Equal({"Alpha task", "Zeta task"}, Titles(Manager.lvToDo))
+                Assert.Equal(byDate, Titles(Manager.lvEvents))
+            End Sub)
+    End Sub
 End Class

@@ -97,4 +97,92 @@ Public Class LeadManagerTests
                 Assert.Equal("New", Manager.lvMain.Items(0).SubItems(1).Text)
             End Sub)
     End Sub
+
+    Private Shared Function ListedTitles() As String()
+        Return Manager.lvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+    Private Shared Function StatusNode(status As String) As TreeNode
+        Dim root = Manager.tvLeads.Nodes(0)
+        Return If(root.Text = status, root, root.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = status))
+    End Function
+
+    ''' <summary>Adds a lead with this status through the Lead Manager's adapter.</summary>
+    Private Shared Sub AddLeadWithStatus(title As String, status As String)
+        Dim id = MenuAndCalendarTests.AddLead(title)
+        Manager.EdbDataSet.leads.FindByid(id).status = status
+        Manager.LeadsTableAdapter.Update(Manager.EdbDataSet)
+        Manager.RefreshAllData()
+    End Sub
+
+    <Fact>
+    Public Sub StatusTreeFiltersAndColumnsSortTheLeadList()
+        StartLeadManager()
+        Run(Sub()
+                AddLeadWithStatus("Banker", "New")
+                AddLeadWithStatus("Clerk", "Application Submitted")
+                AddLeadWithStatus("Analyst", "Application Submitted")
+                Manager.tvLeads.SelectedNode = StatusNode("Application Submitted")
+                Assert.Equal({"Analyst", "Clerk"}, ListedTitles())
+                Assert.Equal("2", Manager.lblTotalView.Text)
+                Assert.Equal("3", Manager.lblTotal.Text)
+                Manager.tvLeads.SelectedNode = StatusNode("Interview Scheduled")
+                Assert.Empty(ListedTitles())
+                Manager.tvLeads.SelectedNode = StatusNode("All Job Leads")
+                Assert.Equal({"Analyst", "Banker", "Clerk"}, ListedTitles())
+                Assert.Equal("3", Manager.lblTotalView.Text)
+
+                CalendarTests.ClickColumn(Manager.lvMain, 1) ' Status
+                Assert.Equal("Banker", ListedTitles()(2))
+                CalendarTests.ClickColumn(Manager.lvMain, 1)
+                Assert.Equal("Banker", ListedTitles()(0))
+                CalendarTests.ClickColumn(Manager.lvMain, 0) ' Job Title
+                Assert.Equal({"Analyst", "Banker", "Clerk"}, ListedTitles())
+                CalendarTests.ClickColumn(Manager.lvMain, 0)
+                Assert.Equal({"Clerk", "Banker", "Analyst"}, ListedTitles())
+
+                Manager.lvMain.Items(0).Focused = True
+                Manager.lvMain.Items(0).Selected = True
+                Assert.Equal("Clerk", Manager.lblSelectedJobTitle.Text)
+                Assert.Equal("About Clerk", Manager.tbQuickViewDescription.Text)
+            End Sub)
+    End Sub
+
+    ''' <summary>Drags the listed lead onto a status node with the mouse, as a user does.</summary>
+    Private Shared Sub DragLeadTo(title As String, status As String, Optional answerWith As DialogResult = DialogResult.None)
+        Dim from, target As Drawing.Point
+        Run(Sub()
+                Dim item = Manager.lvMain.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = title)
+                from = Manager.lvMain.PointToScreen(New Drawing.Point(item.Bounds.X + 20, item.Bounds.Y + item.Bounds.Height \ 2))
+                Dim node = StatusNode(status)
+                target = Manager.tvLeads.PointToScreen(New Drawing.Point(node.Bounds.X + 10, node.Bounds.Y + node.Bounds.Height \ 2))
+            End Sub)
+        If answerWith <> DialogResult.None Then Answer(answerWith)
+        Dim drag = Process.Start("xdotool", String.Format("mousemove {0} {1} mousedown 1 sleep 0.3 mousemove {2} {3} sleep 0.3 mousemove {4} {5} sleep 0.3 mousemove {6} {7} sleep 0.3 mouseup 1 sleep 1",
+                                                            from.X, from.Y, from.X + 10, from.Y + 10, (from.X + target.X) \ 2, (from.Y + target.Y) \ 2, target.X, target.Y))
+        drag.WaitForExit()
+        Run(Sub() Application.DoEvents())
+    End Sub
+
+    <Fact>
+    Public Sub DroppingALeadOnAStatusChangesIt()
+        StartLeadManager()
+        Run(Sub()
+                AddLeadWithStatus("Clerk", "Application Submitted")
+                Dim lead = Manager.EdbDataSet.leads(0)
+                lead.datemodified = Now.Date.AddDays(-3)
+                Manager.LeadsTableAdapter.Update(Manager.EdbDataSet)
+                Manager.RefreshAllData()
+                Manager.Build_lvMain(Manager.strView)
+            End Sub)
+        DragLeadTo("Clerk", "Application Submitted")
+        DragLeadTo("Clerk", "All Job Leads")
+        Assert.Empty(Dialogs)
+        Assert.Equal("Application Submitted", New leadsTableAdapter().GetData()(0).status)
+        DragLeadTo("Clerk", "Interview Scheduled", DialogResult.Yes)
+        Assert.Contains("Change Status", Dialogs.Single())
+        Dim saved = New leadsTableAdapter().GetData()(0)
+        Assert.Equal("Interview Scheduled", saved.status)
+        Assert.Equal(Now.Date, saved.datemodified)
+    End Sub
 End Class
