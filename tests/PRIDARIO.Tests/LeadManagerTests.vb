@@ -185,4 +185,43 @@ Public Class LeadManagerTests
         Assert.Equal("Interview Scheduled", saved.status)
         Assert.Equal(Now.Date, saved.datemodified)
     End Sub
+
+    <Fact>
+    Public Sub AssociatedFilesComeBackOnlyOnOkAndAreSaved()
+        StartLeadManager()
+        Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "resume.pdf"), "resume")
+        File.WriteAllText(Path.Combine(folder, "cover.pdf"), "cover")
+        AnswerFile(Path.Combine(folder, "resume.pdf"))
+        Run(Sub()
+                MenuAndCalendarTests.AddLead("Engineer")
+                Manager.lvMain.Items(0).Focused = True
+                Manager.lvMain.Items(0).Selected = True
+                Manager.btnView.PerformClick()
+                Manager.btnUnlockDetails.PerformClick()
+                Manager.btnManageFiles.PerformClick()
+                Dim fileManager = PRIDARIO.My.MyProject.Forms.frmFileManager
+                fileManager.btnSelectResume.PerformClick()
+                Assert.Equal("resume.pdf", fileManager.lblResumeName.Text)
+                fileManager.btnCancel.PerformClick()
+                Assert.Equal("", Manager.lblResumeDisplay.Text)
+            End Sub)
+        AnswerFile(Path.Combine(folder, "resume.pdf"))
+        AnswerFile(Path.Combine(folder, "cover.pdf"))
+        Run(Sub()
+                Manager.btnManageFiles.PerformClick()
+                Dim fileManager = PRIDARIO.My.MyProject.Forms.frmFileManager
+                fileManager.btnSelectResume.PerformClick()
+                fileManager.btnSelectCover.PerformClick()
+                fileManager.btnRemoveCover.PerformClick()
+                fileManager.btnOK.PerformClick()
+                Assert.Equal("resume.pdf", Manager.lblResumeDisplay.Text)
+                Assert.Equal("None", Manager.lblCoverDisplay.Text)
+                Manager.btnSaveDetails.PerformClick()
+            End Sub)
+        Dim saved = SavedLeads()(0)
+        Assert.Equal("resume.pdf", saved.resumepath)
+        Assert.Equal("None", saved.coverpath)
+    End Sub
 End Class

@@ -38,6 +38,8 @@ Module Ui
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If form.Modal AndAlso form.Visible AndAlso Not answered.Contains(form) Then
                 answered.Add(form)
+                ' A modal form is hidden, not disposed, when it closes, so it may be shown again.
+                AddHandler form.FormClosed, Sub(closed, args) answered.Remove(DirectCast(closed, Form))
                 Dialogs.Add(form.Text)
                 If answers.Count > 0 Then
                     answers.Dequeue()(form)
@@ -79,7 +81,6 @@ Module Ui
     ''' <summary>Runs the steps on the WinForms thread, fails on an error or an unanswered dialog.</summary>
     Sub Run(steps As Action)
         Start()
-        ' A modal form is hidden, not disposed, when it closes, so it may be shown again.
         answered.Clear()
         Dim failure As Exception = Nothing
         Dim done = host.BeginInvoke(CType(Sub()
