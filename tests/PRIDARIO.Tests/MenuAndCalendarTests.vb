@@ -85,8 +85,9 @@ Public Class MenuAndCalendarTests
     End Sub
 
     <Fact>
-    Public Sub ViewMenuSwitchesTabs()
+    Public Sub MenuItemsSwitchTabsAndStartTheirJobs()
         LeadManagerTests.StartLeadManager()
+        Answer(DialogResult.No) ' leave the unlocked record open
         Run(Sub()
                 AddLead("Engineer")
                 Manager.mnuViewCalendar.PerformClick()
@@ -98,7 +99,17 @@ Public Class MenuAndCalendarTests
                 Manager.mnuViewLeadDetails.PerformClick()
                 Assert.Same(Manager.tabDetails, Manager.TabControl1.SelectedTab)
                 Assert.Equal("Engineer", Manager.tbJobTitle.Text)
+
+                Manager.mnuFileNewCalendarEntry.PerformClick()
+                Assert.EndsWith("New Calendar Entry", PRIDARIO.My.MyProject.Forms.frmCalendarEntry.Text)
+                PRIDARIO.My.MyProject.Forms.frmCalendarEntry.btnCancel.PerformClick()
+                Manager.mnuFileCreateNewLead.PerformClick()
+                Assert.False(Manager.tbJobTitle.ReadOnly)
+                Assert.Equal("", Manager.tbJobTitle.Text)
+                Manager.mnuFileExit.PerformClick()
+                Assert.True(Manager.Visible)
             End Sub)
+        Assert.Contains("Unlocked Record", Dialogs.Single())
     End Sub
 
     ''' <summary>Lets Timer1 run until a reminder pops up and returns it.</summary>
