@@ -9,7 +9,7 @@ Public Class PrintingTests
         End Get
     End Property
 
-    Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+    Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     Private Shared Sub ClearPrinted()
         If Directory.Exists(PdfFolder) Then Directory.Delete(PdfFolder, True)
