@@ -76,10 +76,17 @@ Partial Public Class frmLead_Manager
     End Sub
 
     ''' <summary>
+    ''' The Lead Details text boxes, as LockLeadDetails lists them.
+    ''' </summary>
+    Private Function DetailTextBoxes() As TextBox()
+        Return New TextBox() {tbJobTitle, tbJobDetails, tbWebpage, tbOrg, tbAddress1, tbAddress2, tbCity, tbState, tbZip, tbCountry, tbPerson, tbTitle, tbeMail, tbPhone, tbPExt, tbFAX, tbFExt, tbOrgWebsite, tbNotes}
+    End Function
+
+    ''' <summary>
     ''' Opens empty, unlocked Lead Details for a new lead with status "New" and no files.
     ''' </summary>
     Private Sub CreateNewLead()
-        For Each tbDetail As TextBox In New TextBox() {tbJobTitle, tbJobDetails, tbWebpage, tbOrg, tbAddress1, tbAddress2, tbCity, tbState, tbZip, tbCountry, tbPerson, tbTitle, tbeMail, tbPhone, tbPExt, tbFAX, tbFExt, tbOrgWebsite, tbNotes}
+        For Each tbDetail As TextBox In DetailTextBoxes()
             tbDetail.Text = ""
         Next
         lblStatus.Text = "New"
@@ -115,7 +122,7 @@ Partial Public Class frmLead_Manager
     ''' replaces its label.
     ''' </summary>
     Private Sub UnLockLeadDetails()
-        For Each tbDetail As TextBox In New TextBox() {tbJobTitle, tbJobDetails, tbWebpage, tbOrg, tbAddress1, tbAddress2, tbCity, tbState, tbZip, tbCountry, tbPerson, tbTitle, tbeMail, tbPhone, tbPExt, tbFAX, tbFExt, tbOrgWebsite, tbNotes}
+        For Each tbDetail As TextBox In DetailTextBoxes()
             tbDetail.ReadOnly = False
             tbDetail.BackColor = System.Drawing.SystemColors.Window
         Next
