@@ -2,12 +2,6 @@ Imports System.Windows.Forms
 
 Public Class CalendarTests
 
-    Private Shared ReadOnly Property Manager As frmLead_Manager
-        Get
-            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
-        End Get
-    End Property
-
     Private Shared ReadOnly Property Entry As frmCalendarEntry
         Get
             Return PRIDARIO.My.MyProject.Forms.frmCalendarEntry

@@ -1,6 +1,7 @@
 Public Class DataLayerTests
 
-    Private Shared Function NewLead(ds As edbDataSet, title As String) As edbDataSet.leadsRow
+    ''' <summary>Adds a lead with empty optional fields to the dataset.</summary>
+    Friend Shared Function NewLead(ds As edbDataSet, title As String) As edbDataSet.leadsRow
         Dim row = ds.leads.NewleadsRow()
         For Each column As DataColumn In ds.leads.Columns
             If column.DataType Is GetType(String) Then row(column) = ""

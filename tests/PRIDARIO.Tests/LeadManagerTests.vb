@@ -2,12 +2,6 @@ Imports System.Windows.Forms
 
 Public Class LeadManagerTests
 
-    Private Shared ReadOnly Property Manager As frmLead_Manager
-        Get
-            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
-        End Get
-    End Property
-
     ''' <summary>Starts the program inside its trial and opens the Lead Manager with "Try it out!".</summary>
     Friend Shared Sub StartLeadManager()
         NewRun()

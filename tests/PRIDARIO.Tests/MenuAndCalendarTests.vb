@@ -2,21 +2,11 @@ Imports System.Windows.Forms
 
 Public Class MenuAndCalendarTests
 
-    Private Shared ReadOnly Property Manager As frmLead_Manager
-        Get
-            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
-        End Get
-    End Property
-
     ''' <summary>Adds a lead and calendar rows through the Lead Manager's own adapters and reloads.</summary>
     Friend Shared Function AddLead(title As String, Optional notes As String = "") As Integer
-        Dim row = Manager.EdbDataSet.leads.NewleadsRow()
-        For Each column As DataColumn In Manager.EdbDataSet.leads.Columns
-            If column.DataType Is GetType(String) Then row(column) = ""
-        Next
-        row.title = title : row.desc = "About " & title : row.status = "New" : row.leadnotes = notes
+        Dim row = DataLayerTests.NewLead(Manager.EdbDataSet, title)
+        row.desc = "About " & title : row.leadnotes = notes
         row.dateadded = Now.Date : row.datemodified = Now.Date
-        Manager.EdbDataSet.leads.AddleadsRow(row)
         Manager.LeadsTableAdapter.Update(Manager.EdbDataSet)
         Manager.RefreshAllData()
         Manager.Build_lvMain(Manager.strView)

@@ -3,12 +3,6 @@ Imports System.Windows.Forms
 ''' <summary>Prints to the machine's PDF printer and reads the jobs back with pdftotext.</summary>
 Public Class PrintingTests
 
-    Private Shared ReadOnly Property Manager As frmLead_Manager
-        Get
-            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
-        End Get
-    End Property
-
     Private Shared ReadOnly PdfFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
 
     Private Shared Sub ClearPrinted()

@@ -81,7 +81,6 @@ Module Ui
     ''' <summary>Runs the steps on the WinForms thread, fails on an error or an unanswered dialog.</summary>
     Sub Run(steps As Action)
         Start()
-        answered.Clear()
         Dim failure As Exception = Nothing
         Dim done = host.BeginInvoke(CType(Sub()
                                               Try
@@ -103,6 +102,13 @@ Module Ui
         Assert.Empty(Unexpected)
         Assert.Empty(answers)
     End Sub
+
+    ''' <summary>The Lead Manager's default instance; read it on the WinForms thread.</summary>
+    ReadOnly Property Manager As frmLead_Manager
+        Get
+            Return PRIDARIO.My.MyProject.Forms.frmLead_Manager
+        End Get
+    End Property
 
     ''' <summary>A new program run: fresh edb.sdf, no open forms, no default form instances.</summary>
     Sub NewRun()
