@@ -466,8 +466,8 @@ Public Class frmCalendarEntry
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         '   RESTORE "EDIT" and "DELETE" BUTTONS
-        frmLead_Manager.btnEditCalendarEntry.Enabled = True
-        frmLead_Manager.btnDeleteCalendarEntry.Enabled = True
+        frmLead_Manager.btnEditCalendarEntry.Enabled = frmLead_Manager.intselectedCalendarItem <> -1
+        frmLead_Manager.btnDeleteCalendarEntry.Enabled = frmLead_Manager.intselectedCalendarItem <> -1
         frmLead_Manager.blnMaintenance = False
         Me.Close()
     End Sub

@@ -66,6 +66,7 @@ Public Class frmJobSearchConfig
             End If
             intRowCount += 1
         Next
+        lvSearchSites_SelectedIndexChanged(lvSearchSites, EventArgs.Empty)
         blnFormLoaded = True
     End Sub
 
@@ -170,9 +171,8 @@ Public Class frmJobSearchConfig
             foundRow.Delete()
             Call frmLead_Manager.JobwebsitesTableAdapter.Update(frmLead_Manager.EdbDataSet)
             LoadWebsiteConfig()
+            intSelectedWebsite = 0
         End If
-        ' This is cleared on both Yes and No.
-        intSelectedWebsite = 0
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -247,6 +247,7 @@ Partial Public Class frmLead_Manager
         ValidateDetailsTab()
         Me.Cursor = Cursors.Arrow
         tvLeads.Select()
+        tvLeads.SelectedNode = tvLeads.Nodes(0)
         'set ColWidths
         lvMain.Columns(0).Width = lvMain.Width - 335   'adjusts the width of lvMain column 1
         lvEvents.Columns(0).Width = lvEvents.Width - 305  'adjusts the width of lvEvents column 1

@@ -193,7 +193,7 @@ Partial Public Class frmLead_Manager
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles btnView.Click, mnuViewLeadDetails.Click
 
-        ViewJobLeadDetail()
+        If lvMain.SelectedItems.Count > 0 Then ViewJobLeadDetail()
 
     End Sub
 

@@ -1,15 +1,11 @@
-' Stand-in for the RichTextBoxPrintCtrl control: a RichTextBox that prints its text page by page.
-' The original has the rich edit control render into the printer; this one draws the plain text
-' in the control's font and colour with System.Drawing, wrapping lines at spaces.
+' Stand-in for the RichTextBoxPrintCtrl control: a RichTextBox that prints its plain text by pages.
 Namespace RichTextBoxPrint.vb.RichTextBoxPrintCtrl
 
     Public Class RichTextBoxPrintCtrl
         Inherits RichTextBox
 
-        ''' <summary>
-        ''' Draws the text from charFrom up to charTo inside e.MarginBounds and returns the index of
-        ''' the first character that did not fit, which is charTo when all of it did.
-        ''' </summary>
+        ''' <summary>Draws the text from charFrom up to charTo inside e.MarginBounds and returns the
+        ''' index of the first character that did not fit (charTo when all of it did).</summary>
         Public Function Print(ByVal charFrom As Integer, ByVal charTo As Integer, ByVal e As PrintPageEventArgs) As Integer
             ' The page is laid out and drawn in points; MarginBounds is in hundredths of an inch.
             e.Graphics.PageUnit = GraphicsUnit.Point
@@ -23,15 +19,16 @@ Namespace RichTextBoxPrint.vb.RichTextBoxPrintCtrl
 
             Using brush As New SolidBrush(ForeColor)
                 Do While position < charTo AndAlso y + lineHeight <= bounds.Bottom
-                    ' A line runs to the next line break, shortened at a space while it is too wide.
+                    ' A line runs to the next line break, or to the last space that fits in the width.
                     Dim lineEnd As Integer = Text.IndexOf(ControlChars.Lf, position, charTo - position)
                     If lineEnd < 0 Then lineEnd = charTo
-                    Dim length As Integer = lineEnd - position
-                    Do While length > 1 AndAlso e.Graphics.MeasureString(Text.Substring(position, length), Font, PointF.Empty, format).Width > bounds.Width
-                        Dim space As Integer = Text.LastIndexOf(" "c, position + length - 2, length - 1)
-                        length = If(space > position, space - position + 1, length - 1)
-                    Loop
-
+                    Dim length As Integer = 64, fitted, lines As Integer
+                    Do
+                        length = Math.Min(lineEnd - position, length * 2)
+                        e.Graphics.MeasureString(Text.Substring(position, length), Font, New SizeF(bounds.Width, lineHeight), format, fitted, lines)
+                    Loop While fitted = length AndAlso length < lineEnd - position
+                    Dim space As Integer = If(fitted < length, Text.LastIndexOf(" "c, position + fitted, fitted), 0)
+                    If fitted < length Then length = If(space > position, space - position + 1, Math.Max(fitted, 1))
                     e.Graphics.DrawString(Text.Substring(position, length).TrimEnd(ControlChars.Cr), Font, brush, bounds.Left, y, format)
                     position += length
                     If position = lineEnd AndAlso position < charTo Then position += 1

@@ -91,6 +91,22 @@ Public Class CalendarTests
             End Sub)
         Assert.Equal(0, Saved().Count)
     End Sub
+
+    <Fact>
+    Public Sub NewEntryCancelledAfterADeleteLeavesEditAndDeleteOff()
+        LeadManagerTests.StartLeadManager()
+        Answer(DialogResult.Yes) ' delete
+        Run(Sub()
+                MenuAndCalendarTests.AddCalendarEntry(0, "Update resume", Now.AddDays(1), New Date(9000, 12, 31), 0, -1)
+                Manager.mnuViewCalendar.PerformClick()
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                SelectItem(Manager.lvToDo, "Update resume")
+                Manager.btnDeleteCalendarEntry.PerformClick()
+                Manager.btnNewCalendarEntry.PerformClick()
+                Entry.btnCancel.PerformClick()
+                Assert.False(Manager.btnEditCalendarEntry.Enabled OrElse Manager.btnDeleteCalendarEntry.Enabled)
+            End Sub)
+    End Sub
     Private Shared Function Titles(list As ListView) As String()
         Return list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function

@@ -34,6 +34,12 @@ Public Class JobSiteTests
         Return ds.jobwebsites.SingleOrDefault(Function(r) r.sitename = name)
     End Function
 
+    ''' <summary>Opens the site configuration from the Internet Job Browser.</summary>
+    Private Shared Sub OpenConfig()
+        PRIDARIO.My.MyProject.Forms.frmLead_Manager.btnBrowser.PerformClick()
+        GetType(Label).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Browser.lblConfigure, New Object() {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub JobSitesAreAddedEditedEnabledMadeDefaultAndDeleted()
         LeadManagerTests.StartLeadManager()
@@ -43,8 +49,7 @@ Public Class JobSiteTests
         AnswerEditor("Beta Jobs", "http://beta.example/search")
         Answer(DialogResult.Yes) ' delete
         Run(Sub()
-                PRIDARIO.My.MyProject.Forms.frmLead_Manager.btnBrowser.PerformClick()
-                GetType(Label).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Browser.lblConfigure, New Object() {EventArgs.Empty})
+                OpenConfig()
                 Config.btnAdd.PerformClick()
                 Config.btnAdd.PerformClick()
                 Config.btnAdd.PerformClick()
@@ -65,5 +70,23 @@ Public Class JobSiteTests
         Assert.Equal("http://beta.example/search", Saved("Beta Jobs").siteurl)
         Assert.Equal(CByte(0), Saved("Beta Jobs").siteenabled)
         Assert.Null(Saved("Gamma Jobs"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSiteAnsweredNoThenYesDeletesThatSite()
+        LeadManagerTests.StartLeadManager()
+        AnswerEditor("Alpha Jobs", "http://alpha.example")
+        Answer(DialogResult.No)
+        Answer(DialogResult.Yes)
+        Run(Sub()
+                OpenConfig()
+                Config.btnAdd.PerformClick()
+                Site("Alpha Jobs").Selected = True
+                Config.btnDelete.PerformClick()
+                Config.btnDelete.PerformClick()
+                Assert.Equal(0, Config.lvSearchSites.Items.Count)
+                Assert.False(Config.btnEdit.Enabled OrElse Config.btnDelete.Enabled OrElse Config.btnDefault.Enabled)
+            End Sub)
+        Assert.Null(Saved("Alpha Jobs"))
     End Sub
 End Class

@@ -92,6 +92,32 @@ Public Class LeadManagerTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SavedLeadsAreListedAtStartWithNoMessage()
+        NewRun()
+        StartupTests.SetMisc(1, Now, "00000-00000-00000-00000-00000")
+        Dim ds As New edbDataSet()
+        DataLayerTests.NewLead(ds, "Engineer")
+        Call New leadsTableAdapter().Update(ds)
+        Run(Sub()
+                PRIDARIO.My.MyProject.Forms.frmStartup.Show()
+                PRIDARIO.My.MyProject.Forms.frmStartup.btnEvaluate.PerformClick()
+                Manager.Timer1.Enabled = False
+                Assert.Equal({"Engineer"}, ListedTitles())
+            End Sub)
+        Assert.Empty(Dialogs)
+    End Sub
+
+    <Fact>
+    Public Sub ViewLeadDetailsWithNoLeadSelectedStaysOnJobLeads()
+        StartLeadManager()
+        Run(Sub()
+                MenuAndCalendarTests.AddLead("Engineer")
+                Manager.mnuViewLeadDetails.PerformClick()
+                Assert.Same(Manager.tabLeads, Manager.TabControl1.SelectedTab)
+            End Sub)
+    End Sub
+
     Private Shared Function ListedTitles() As String()
         Return Manager.lvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function

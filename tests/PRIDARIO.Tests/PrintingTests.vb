@@ -110,7 +110,8 @@ Public Class PrintingTests
     Public Sub LongLeadPrintsOnSeveralPagesWithNothingLost()
         LeadManagerTests.StartLeadManager()
         ClearPrinted()
-        Dim notes = String.Join(vbCrLf, Enumerable.Range(1, 120).Select(Function(i) "Note line " & i))
+        Dim notes = String.Join(vbCrLf, Enumerable.Range(1, 120).Select(Function(i) "Note line " & i)) &
+            vbCrLf & String.Join(" ", Enumerable.Range(1, 2000).Select(Function(i) "word" & i))
         Answer(DialogResult.OK)
         Run(Sub()
                 MenuAndCalendarTests.AddLead("Long Lead", notes)
@@ -121,5 +122,7 @@ Public Class PrintingTests
         Assert.True(text.Split(ControlChars.FormFeed).Length > 2, "expected more than one page")
         Dim lines = text.Split(New Char() {ControlChars.Lf, ControlChars.FormFeed}).Where(Function(l) l.StartsWith("Note line ")).ToList()
         Assert.Equal(Enumerable.Range(1, 120).Select(Function(i) "Note line " & i), lines)
+        Dim words = System.Text.RegularExpressions.Regex.Matches(text, "\bword\d+\b").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Value)
+        Assert.Equal(Enumerable.Range(1, 2000).Select(Function(i) "word" & i), words)
     End Sub
 End Class

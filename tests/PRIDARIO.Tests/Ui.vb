@@ -115,6 +115,7 @@ Module Ui
         FreshCopy()
         answers.Clear()
         errors.Clear()
+        Unexpected.Clear()
         Run(Sub()
                 For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     form.Dispose()
@@ -126,6 +127,5 @@ Module Ui
             End Sub)
         answered.Clear()
         Dialogs.Clear()
-        Unexpected.Clear()
     End Sub
 End Module
