@@ -4,7 +4,7 @@
 #   bash run.sh start   starts the program
 set -e
 cd "$(dirname "$0")"
-packages="mono-complete libmono-sqlite4.0-cil libasound2 xvfb xauth xdotool xdg-utils cups printer-driver-cups-pdf poppler-utils"
+packages="locales mono-complete libmono-sqlite4.0-cil libasound2 xvfb xauth xdotool xdg-utils xchm fonts-liberation cups printer-driver-cups-pdf poppler-utils"
 dpkg -s $packages >/dev/null 2>&1 || { apt-get update && apt-get install -y $packages; }
 # The printer stand-in: CUPS with a PDF printer as the default, when there is none; each print
 # job lands as a PDF in $HOME/PDF.
@@ -16,6 +16,10 @@ if ! lpstat -d 2>/dev/null | grep -q "system default destination:"; then
 fi
 # The sound card stand-in: ALSA's default device writes to a file (stubs/alsa).
 export ALSA_CONFIG_PATH=/usr/share/alsa/alsa.conf:$PWD/stubs/alsa/asound.conf
+# The font stand-in: "Microsoft Sans Serif" is drawn with Liberation Sans (stubs/fonts).
+export FONTCONFIG_FILE=$PWD/stubs/fonts/fonts.conf
+# LANG names en_US.UTF-8, which the help viewer (xchm) sets up through the C library.
+locale -a | grep -qx en_US.utf8 || { sed -i 's/^# *en_US.UTF-8 UTF-8/en_US.UTF-8 UTF-8/' /etc/locale.gen; locale-gen; }
 export LANG=en_US.UTF-8 MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 
 case "${1:-test}" in

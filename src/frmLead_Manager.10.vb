@@ -389,22 +389,20 @@ Partial Public Class frmLead_Manager
     Private Sub mnuHelpPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpPurchase.Click
         ' load the software purchase page in the users default browser
         Dim strWebsite As String = "http://www.product-site.example/software/job-lead-organizer.htm"
-        ' On .NET Framework, Process.Start with a URL goes through the shell, which opens it in
-        ' the default browser.
-        Call System.Diagnostics.Process.Start(strWebsite)
+        Call OpenWithSystem(strWebsite)
     End Sub
 
     Private Sub mnuHelpInternetForum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpInternetForum.Click
         ' load the software support page in the users default browser
         Dim strWebsite As String = "http://www.product-site.example/software/forums/index.html"
-        Call System.Diagnostics.Process.Start(strWebsite)
+        Call OpenWithSystem(strWebsite)
     End Sub
 
     Private Sub mnuHelpDocumentation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpDocumentation.Click
         ' The help path is built from the executable's folder, not the current directory, so it
         ' resolves wherever the program was started from. The .chm file opens in whatever program
-        ' Windows associates with that type.
-        Call System.Diagnostics.Process.Start( _
+        ' the system associates with that type.
+        Call OpenWithSystem( _
             Path.Combine(Application.StartupPath, _
             "resources\job-lead-organizer-help.chm"))
     End Sub

@@ -214,12 +214,12 @@ vlderror:
 
 
         Dim strURL As String = "http://www.softwarevendor.example/BRIDEDOR-Software/job-lead-organizer.htm"
-        Process.Start(strURL)
+        OpenWithSystem(strURL)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim strURL As String = "http://www.softwarevendor.example/BRIDEDOR-Software/job-lead-organizer.htm"
-        Process.Start(strURL)
+        OpenWithSystem(strURL)
     End Sub
 
 End Class

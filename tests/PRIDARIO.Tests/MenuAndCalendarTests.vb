@@ -102,6 +102,38 @@ Public Class MenuAndCalendarTests
         Assert.Contains("Unlocked Record", Dialogs.Single())
     End Sub
 
+    <Fact>
+    Public Sub HelpDocumentationAndPurchaseGoToTheSystemOpener()
+        LeadManagerTests.StartLeadManager()
+        ' A recording xdg-open, first in PATH.
+        Dim folder = Path.Combine(Path.GetTempPath(), "pridario-opener")
+        Dim record = Path.Combine(folder, "opened.txt")
+        Directory.CreateDirectory(folder)
+        File.Delete(record)
+        File.WriteAllText(Path.Combine(folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & record & """" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x xdg-open") With {.WorkingDirectory = folder, .UseShellExecute = False}).WaitForExit()
+        Dim systemPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & systemPath)
+        Try
+            Run(Sub()
+                    Manager.mnuHelpDocumentation.PerformClick()
+                    Manager.mnuHelpPurchase.PerformClick()
+                End Sub)
+            Dim until = Now.AddSeconds(10)
+            Do Until File.Exists(record) AndAlso File.ReadAllLines(record).Length = 2 OrElse Now > until
+                Threading.Thread.Sleep(100)
+            Loop
+        Finally
+            Environment.SetEnvironmentVariable("PATH", systemPath)
+        End Try
+        Dim opened = File.ReadAllLines(record)
+        Assert.Contains("http://www.product-site.example/software/job-lead-organizer.htm", opened)
+        ' The path is built from the folder of the running program (here the test host), where the
+        ' build puts the help file.
+        Assert.Contains(Path.Combine(Application.StartupPath, "resources/job-lead-organizer-help.chm"), opened)
+        Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources/job-lead-organizer-help.chm")))
+    End Sub
+
     ''' <summary>Lets Timer1 run until a reminder pops up and returns it.</summary>
     Private Shared Function WaitForReminder() As frmReminder
         Manager.Timer1.Enabled = True
