@@ -2,11 +2,18 @@ Imports System.Windows.Forms
 
 Public Class LeadManagerTests
 
-    ''' <summary>Starts the program inside its trial and opens the Lead Manager with "Try it out!".</summary>
-    Friend Shared Sub StartLeadManager()
+    ''' <summary>Starts the program inside its trial and opens the Lead Manager with "Try it out!",
+    ''' with one saved lead when a title is given.</summary>
+    Friend Shared Sub StartLeadManager(Optional savedLead As String = Nothing)
         NewRun()
         StartupTests.SetMisc(1, Now, "00000-00000-00000-00000-00000")
-        Answer(DialogResult.OK) ' no job leads yet
+        If savedLead Is Nothing Then
+            Answer(DialogResult.OK) ' no job leads yet
+        Else
+            Dim ds As New edbDataSet()
+            DataLayerTests.NewLead(ds, savedLead)
+            Call New leadsTableAdapter().Update(ds)
+        End If
         Run(Sub()
                 PRIDARIO.My.MyProject.Forms.frmStartup.Show()
                 PRIDARIO.My.MyProject.Forms.frmStartup.btnEvaluate.PerformClick()
@@ -94,18 +101,8 @@ Public Class LeadManagerTests
 
     <Fact>
     Public Sub SavedLeadsAreListedAtStartWithNoMessage()
-        NewRun()
-        StartupTests.SetMisc(1, Now, "00000-00000-00000-00000-00000")
-        Dim ds As New edbDataSet()
-        DataLayerTests.NewLead(ds, "Engineer")
-        Call New leadsTableAdapter().Update(ds)
-        Run(Sub()
-                PRIDARIO.My.MyProject.Forms.frmStartup.Show()
-                PRIDARIO.My.MyProject.Forms.frmStartup.btnEvaluate.PerformClick()
-                Manager.Timer1.Enabled = False
-                Assert.Equal({"Engineer"}, ListedTitles())
-            End Sub)
-        Assert.Empty(Dialogs)
+        StartLeadManager("Engineer") ' a "No Job Leads" message would be unanswered and fail here
+        Run(Sub() Assert.Equal({"Engineer"}, ListedTitles()))
     End Sub
 
     <Fact>
