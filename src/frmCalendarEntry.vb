@@ -17,13 +17,15 @@ Public Class frmCalendarEntry
     Dim blnCompleted As Boolean
 
     Private Sub frmCalendarEntry_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Load disabled the lead manager, and this handler re-enables it on every kind of close.
+        ' Load disabled the lead manager and set blnMaintenance, and this handler undoes both on
+        ' every kind of close.
         frmLead_Manager.Enabled = True
+        frmLead_Manager.blnMaintenance = False
     End Sub
 
     Private Sub frmCalendarEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' blnMaintenance stays True while this dialog is open. Save, Cancel and Delete set it back
-        ' to False.
+        ' blnMaintenance stays True while this dialog is open. Save, Cancel, Delete and any other
+        ' close set it back to False.
         frmLead_Manager.blnMaintenance = True
         Me.Text = frmLead_Manager.strWindowTitle & " - Calendar Entry"
         frmLead_Manager.blnSortEvent = False
@@ -183,7 +185,8 @@ Public Class frmCalendarEntry
                 RadioMinutes.Enabled = True
                 lblBefore.Enabled = True
             Else
-                ComboBoxNotify.Enabled = True
+                blnNotify = False
+                ComboBoxNotify.Enabled = False
                 CheckBoxNotify.Checked = False
                 RadioDays.Enabled = False
                 RadioHours.Enabled = False
@@ -378,6 +381,18 @@ Public Class frmCalendarEntry
             '   *
             '   ****************************************************
 
+            '   ASSURE TITLE IS ENTERED, before the shared row is changed
+            If strTitle = "" Then
+                MessageBox.Show("Please Enter a Title for this Calendar Entry.", frmLead_Manager.strWindowTitle & " - Calendar Entry Missing Title", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
+            '   ASSURE DETAILS ARE ENTERED
+            If strDetails = "" Then
+                MessageBox.Show("Please Enter a Description for this Calendar Entry.", frmLead_Manager.strWindowTitle & " - Calendar Entry Missing Title", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
             '   ASSIGN AS "Event" or "To-Do List Item"
             If RadioEvent.Checked Then
                 frmLead_Manager.EdbDataSet.calendar.Item(Findex).caltype = 1
@@ -406,18 +421,6 @@ Public Class frmCalendarEntry
                 '   NO Notification
                 frmLead_Manager.EdbDataSet.calendar.Item(Findex).calremind = 0
                 frmLead_Manager.EdbDataSet.calendar.Item(Findex).caldateremind = #12/31/9000#
-            End If
-
-            '   ASSURE TITLE IS ENTERED
-            If strTitle = "" Then
-                MessageBox.Show("Please Enter a Title for this Calendar Entry.", frmLead_Manager.strWindowTitle & " - Calendar Entry Missing Title", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-
-            '   ASSURE DETAILS ARE ENTERED
-            If strDetails = "" Then
-                MessageBox.Show("Please Enter a Description for this Calendar Entry.", frmLead_Manager.strWindowTitle & " - Calendar Entry Missing Title", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
             End If
 
             '   ASSIGN TITLE
@@ -630,27 +633,19 @@ Public Class frmCalendarEntry
 
         FixDateFormat = ""
         Dim spacesFound As Integer
-        Dim tempMinutes As String
         Dim dateString As String = ""
         Dim tempTime As String = ""
 
-        tempMinutes = ""
         spacesFound = 0
 
         '   FIRST PORTION
         dateString = FormatDateTime(CDate(datOld), DateFormat.ShortDate).ToString
 
-        '   SECOND PORTION
-        tempTime = FormatDateTime(CDate(datOld), DateFormat.LongTime).ToString
-
-        '   PRESERVE AM/PM
-        tempMinutes = Microsoft.VisualBasic.Right(tempTime, 3)
-
-        '   REMOVE SECONDS AND AM/PM PORTION
-        tempTime = Microsoft.VisualBasic.Left(tempTime, Microsoft.VisualBasic.Len(tempTime) - 6)
+        '   SECOND PORTION, without seconds and with AM/PM where the system's time format has it
+        tempTime = CDate(datOld).ToShortTimeString
 
         '   REASSEMBLE
-        FixDateFormat = dateString & " " & tempTime & tempMinutes
+        FixDateFormat = dateString & " " & tempTime
 
     End Function
 

@@ -64,9 +64,7 @@ Public Class frmJobWebsiteEdit
             intPosition = frmLead_Manager.JobwebsitesBindingSource.Find("siteid", intJobSearchSelectedItem)
             frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).sitename = tbFriendlyName.Text
             frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).siteurl = tbWebsiteURL.Text
-            ' An edit also resets the site to non-default and enabled, the same as a new row.
-            frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).sitedefault = 0
-            frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).siteenabled = 1
+            ' An edit changes only the name and address; the default and enabled flags stay.
         End If
         ' Until this Update runs, the new or edited row exists only in the DataSet, so it comes
         ' before the data and site list are reloaded.

@@ -11,9 +11,10 @@ Partial Public Class frmLead_Manager
 #Region "Database - Backup/Restore"
 
     ''' <summary>
-    ''' Confirms, then deletes and saves every lead, calendar entry and job site before asking for a
-    ''' backup file, then rebuilds all three tables from that file. blnMaintenance stays True in
-    ''' between and is reset on both exits.
+    ''' Confirms, then deletes every lead, calendar entry and job site in the dataset, asks for a
+    ''' backup file and rebuilds all three tables from it. Only a backup that was read whole is saved
+    ''' over the database; otherwise the deletions are undone. blnMaintenance stays True in between
+    ''' and is reset on both exits.
     ''' </summary>
     Private Sub mnuDatabaseRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDatabaseRestore.Click
         ' we're going to delete all leads, calendar entries, todos, and websites, then restore it all from the backup.
@@ -73,9 +74,8 @@ Partial Public Class frmLead_Manager
         For Each rowLeadUpdate In rowLeads
             rowLeadUpdate.Delete()
         Next
-        ' Update sends the pending deletions to the database now, before any backup file is
-        ' chosen.
-        LeadsTableAdapter.Update(EdbDataSet)
+        ' The deletions stay pending in the dataset until the backup has been read; they are saved
+        ' with the restored rows below.
 
         ' then delete all calendar entries from the database
         Dim dtCalendar As DataTable
@@ -87,7 +87,6 @@ Partial Public Class frmLead_Manager
         For Each rowCalendarUpdate In rowCalendar
             rowCalendarUpdate.Delete()
         Next
-        CalendarTableAdapter.Update(EdbDataSet)
 
         ' then we'll delete all job search websites from the database
         Dim dtWebsites As DataTable
@@ -99,16 +98,6 @@ Partial Public Class frmLead_Manager
         For Each rowWebsitesUpdate In rowWebsites
             rowWebsitesUpdate.Delete()
         Next
-        ' All three tables are now emptied and saved. If the file dialog below is cancelled, they
-        ' stay empty.
-        JobwebsitesTableAdapter.Update(EdbDataSet)
-
-
-        ' refresh all data in the grid
-        RefreshAllData()
-
-        ' refresh the listview
-        Build_lvMain(strView)
 
         ' get the database backup file name
         strFileToRestore = ""
@@ -120,7 +109,8 @@ Partial Public Class frmLead_Manager
         ' show an open file dialog to read the backup
         OpenFileDialog1.FileName = ""
         ' The backup text must hold three sections separated by "[***]": leads, calendar and
-        ' websites. Fewer sections make arrData(1) or arrData(2) throw. Each section has one row
+        ' websites. Fewer sections make arrData(1) or arrData(2) throw, and the restore is then
+        ' dropped with a message. Each section has one row
         ' per CRLF-terminated line. Rows are read up to UBound - 1, so the empty piece after a
         ' trailing CRLF is skipped, and so is a final line with no terminator.
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
@@ -130,187 +120,191 @@ Partial Public Class frmLead_Manager
                 ' copy the file name/path to the data store
                 strFileToRestore = OpenFileDialog1.FileName
 
-                ' read the file contents
-                strDBBackup = My.Computer.FileSystem.ReadAllText(strFileToRestore)
+                Try
+                    ' read the file contents
+                    strDBBackup = My.Computer.FileSystem.ReadAllText(strFileToRestore)
 
-                '# BEGIN NEW
+                    '# BEGIN NEW
 
-                Dim intRowNumber As Integer = 0
+                    Dim intRowNumber As Integer = 0
 
-                Dim strLeadTitle As String = ""
-                Dim strLeadDesc As String = ""
-                Dim strLeadJobSite As String = ""
+                    Dim strLeadTitle As String = ""
+                    Dim strLeadDesc As String = ""
+                    Dim strLeadJobSite As String = ""
 
-                ' now, we can split the data back into arrays
-                ' first, split data into leads, calendar, and websites
-                ' [0] Leads
-                ' [1] Calendar Entries
-                ' [2] Job Search Websites array
-                arrData = Split(strDBBackup, strSeperatorData)
+                    ' now, we can split the data back into arrays
+                    ' first, split data into leads, calendar, and websites
+                    ' [0] Leads
+                    ' [1] Calendar Entries
+                    ' [2] Job Search Websites array
+                    arrData = Split(strDBBackup, strSeperatorData)
 
-                '***START - Leads
+                    '***START - Leads
 
-                ' now we can start loading data back into the db
-                ' next, split all Leads from arrData(0) into each row of data
-                arrDataLeads = Split(arrData(0), vbCrLf)
+                    ' now we can start loading data back into the db
+                    ' next, split all Leads from arrData(0) into each row of data
+                    arrDataLeads = Split(arrData(0), vbCrLf)
 
-                ' then, for each row in arrDataLeads()
-                For intRowNumber = 0 To UBound(arrDataLeads) - 1
+                    ' then, for each row in arrDataLeads()
+                    For intRowNumber = 0 To UBound(arrDataLeads) - 1
 
-                    ' split each row in arrDataLeads() into individual leads table columns
-                    arrDataLeadsCurrent = Split(arrDataLeads(intRowNumber), strSeperatorLeads)
+                        ' split each row in arrDataLeads() into individual leads table columns
+                        arrDataLeadsCurrent = Split(arrDataLeads(intRowNumber), strSeperatorLeads)
 
-                    ' loop through arrDataLeadsCurrent() and remove all missing data
-                    For intDataLead = 0 To UBound(arrDataLeadsCurrent) - 1
-                        If IsDBNull(arrDataLeadsCurrent(intDataLead)) Then
-                            arrDataLeadsCurrent(intDataLead) = ""
+                        ' loop through arrDataLeadsCurrent() and remove all missing data
+                        For intDataLead = 0 To UBound(arrDataLeadsCurrent) - 1
+                            If IsDBNull(arrDataLeadsCurrent(intDataLead)) Then
+                                arrDataLeadsCurrent(intDataLead) = ""
+                            End If
+                        Next intDataLead
+
+                        ' add the leads values to a new row in the Leads table
+                        ' first we need to create a new row
+                        Dim rowLeadsNew As edbDataSet.leadsRow
+                        ' A lead row needs 26 "[**]"-separated fields, indexes 0 to 25. A row with
+                        ' fewer fields throws on the first missing index, after earlier rows have
+                        ' already been added to the DataTable, which is then refilled unsaved.
+                        rowLeadsNew = EdbDataSet.leads.NewleadsRow()
+
+                        ' then we can assign values to that row's fields (columns)
+                        rowLeadsNew.title = Replace(arrDataLeadsCurrent(0), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
+                        ' Line breaks inside a field are stored as the token {CRLF}, because real
+                        ' CRLFs separate rows. For example, "Line1{CRLF}Line2" is restored as two
+                        ' lines. Only title, desc, leadnotes and caldetails are converted back.
+                        rowLeadsNew.desc = Replace(arrDataLeadsCurrent(1), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
+                        rowLeadsNew.jobwebsite = arrDataLeadsCurrent(2)
+                        ' These fields are copied as they are, so any {CRLF} token in them stays
+                        ' literal text.
+                        rowLeadsNew.orgname = arrDataLeadsCurrent(3)
+                        rowLeadsNew.orgaddress1 = arrDataLeadsCurrent(4)
+                        rowLeadsNew.orgaddress2 = arrDataLeadsCurrent(5)
+                        rowLeadsNew.orgcity = arrDataLeadsCurrent(6)
+                        rowLeadsNew.orgstate = arrDataLeadsCurrent(7)
+                        rowLeadsNew.orgzip = arrDataLeadsCurrent(8)
+                        rowLeadsNew.orgcountry = arrDataLeadsCurrent(9)
+                        rowLeadsNew.contactname = arrDataLeadsCurrent(10)
+                        rowLeadsNew.contacttitle = arrDataLeadsCurrent(11)
+                        rowLeadsNew.contactemail = arrDataLeadsCurrent(12)
+                        rowLeadsNew.contactphone = arrDataLeadsCurrent(13)
+                        rowLeadsNew.contactphoneext = arrDataLeadsCurrent(14)
+                        rowLeadsNew.contactfax = arrDataLeadsCurrent(15)
+                        rowLeadsNew.contactfaxext = arrDataLeadsCurrent(16)
+                        rowLeadsNew.orgwebsite = arrDataLeadsCurrent(17)
+                        ' InStr returns the 1-based position of the token, or 0 if it is absent, which
+                        ' the If treats as False.
+                        If InStr(arrDataLeadsCurrent(18), "{CRLF}") Then
+                            arrDataLeadsCurrent(18) = Replace(arrDataLeadsCurrent(18), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
                         End If
-                    Next intDataLead
+                        rowLeadsNew.leadnotes = arrDataLeadsCurrent(18)
+                        rowLeadsNew.status = arrDataLeadsCurrent(19)
+                        rowLeadsNew.resumepath = arrDataLeadsCurrent(20)
+                        rowLeadsNew.coverpath = arrDataLeadsCurrent(21)
+                        rowLeadsNew.dateadded = arrDataLeadsCurrent(22)
+                        rowLeadsNew.datemodified = arrDataLeadsCurrent(23)
+                        rowLeadsNew.recommendpath = arrDataLeadsCurrent(24)
+                        rowLeadsNew.referencepath = arrDataLeadsCurrent(25)
 
-                    ' add the leads values to a new row in the Leads table
-                    ' first we need to create a new row
-                    Dim rowLeadsNew As edbDataSet.leadsRow
-                    ' A lead row needs 26 "[**]"-separated fields, indexes 0 to 25. A row with
-                    ' fewer fields throws on the first missing index, after earlier rows have
-                    ' already been added to the DataTable.
-                    rowLeadsNew = EdbDataSet.leads.NewleadsRow()
+                        ' now we can add the row to the Leads table
+                        EdbDataSet.leads.Rows.Add(rowLeadsNew)
 
-                    ' then we can assign values to that row's fields (columns)
-                    rowLeadsNew.title = Replace(arrDataLeadsCurrent(0), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
-                    ' Line breaks inside a field are stored as the token {CRLF}, because real
-                    ' CRLFs separate rows. For example, "Line1{CRLF}Line2" is restored as two
-                    ' lines. Only title, desc, leadnotes and caldetails are converted back.
-                    rowLeadsNew.desc = Replace(arrDataLeadsCurrent(1), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
-                    rowLeadsNew.jobwebsite = arrDataLeadsCurrent(2)
-                    ' These fields are copied as they are, so any {CRLF} token in them stays
-                    ' literal text.
-                    rowLeadsNew.orgname = arrDataLeadsCurrent(3)
-                    rowLeadsNew.orgaddress1 = arrDataLeadsCurrent(4)
-                    rowLeadsNew.orgaddress2 = arrDataLeadsCurrent(5)
-                    rowLeadsNew.orgcity = arrDataLeadsCurrent(6)
-                    rowLeadsNew.orgstate = arrDataLeadsCurrent(7)
-                    rowLeadsNew.orgzip = arrDataLeadsCurrent(8)
-                    rowLeadsNew.orgcountry = arrDataLeadsCurrent(9)
-                    rowLeadsNew.contactname = arrDataLeadsCurrent(10)
-                    rowLeadsNew.contacttitle = arrDataLeadsCurrent(11)
-                    rowLeadsNew.contactemail = arrDataLeadsCurrent(12)
-                    rowLeadsNew.contactphone = arrDataLeadsCurrent(13)
-                    rowLeadsNew.contactphoneext = arrDataLeadsCurrent(14)
-                    rowLeadsNew.contactfax = arrDataLeadsCurrent(15)
-                    rowLeadsNew.contactfaxext = arrDataLeadsCurrent(16)
-                    rowLeadsNew.orgwebsite = arrDataLeadsCurrent(17)
-                    ' InStr returns the 1-based position of the token, or 0 if it is absent, which
-                    ' the If treats as False.
-                    If InStr(arrDataLeadsCurrent(18), "{CRLF}") Then
-                        arrDataLeadsCurrent(18) = Replace(arrDataLeadsCurrent(18), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
-                    End If
-                    rowLeadsNew.leadnotes = arrDataLeadsCurrent(18)
-                    rowLeadsNew.status = arrDataLeadsCurrent(19)
-                    rowLeadsNew.resumepath = arrDataLeadsCurrent(20)
-                    rowLeadsNew.coverpath = arrDataLeadsCurrent(21)
-                    rowLeadsNew.dateadded = arrDataLeadsCurrent(22)
-                    rowLeadsNew.datemodified = arrDataLeadsCurrent(23)
-                    rowLeadsNew.recommendpath = arrDataLeadsCurrent(24)
-                    rowLeadsNew.referencepath = arrDataLeadsCurrent(25)
+                    Next intRowNumber
 
-                    ' now we can add the row to the Leads table
-                    EdbDataSet.leads.Rows.Add(rowLeadsNew)
+                    '*** END - Leads
 
-                Next intRowNumber
+                    '***START - Calendar
 
-                ' update the Leads table
-                LeadsTableAdapter.Update(EdbDataSet)
+                    ' next, split all Calendar data from arrData(1) into each row of data
+                    arrDataCalendar = Split(arrData(1), vbCrLf)
 
-                '*** END - Leads
+                    ' then, for each row in arrDataCalendar()
+                    For intRowNumber = 0 To UBound(arrDataCalendar) - 1
 
-                '***START - Calendar
+                        ' split each row in arrDataCalendar() into individual calendar table columns
+                        arrDataCalendarCurrent = Split(arrDataCalendar(intRowNumber), strSeperatorLeads)
 
-                ' next, split all Calendar data from arrData(1) into each row of data
-                arrDataCalendar = Split(arrData(1), vbCrLf)
+                        ' loop through arrDataCalendarCurrent() and remove all missing data
+                        For intDataCalendar = 0 To UBound(arrDataCalendarCurrent) - 1
+                            If IsDBNull(arrDataCalendarCurrent(intDataCalendar)) Then
+                                arrDataCalendarCurrent(intDataCalendar) = ""
+                            End If
+                        Next intDataCalendar
 
-                ' then, for each row in arrDataCalendar()
-                For intRowNumber = 0 To UBound(arrDataCalendar) - 1
+                        ' add the calendar values to a new row in the Calendar table
+                        ' first we need to create a new row
+                        Dim rowCalendarNew As edbDataSet.calendarRow
+                        ' Calendar rows use the same "[**]" column separator as leads and need 9
+                        ' fields, indexes 0 to 8.
+                        rowCalendarNew = EdbDataSet.calendar.NewcalendarRow()
 
-                    ' split each row in arrDataCalendar() into individual calendar table columns
-                    arrDataCalendarCurrent = Split(arrDataCalendar(intRowNumber), strSeperatorLeads)
+                        ' then we can assign values to that row's fields (columns)
+                        rowCalendarNew.caltype = arrDataCalendarCurrent(0)
+                        ' Field order must match the order the backup was written in. The columns are
+                        ' assigned by position only.
+                        rowCalendarNew.caldatedue = arrDataCalendarCurrent(1)
+                        rowCalendarNew.caldateremind = arrDataCalendarCurrent(2)
+                        rowCalendarNew.calremind = arrDataCalendarCurrent(3)
+                        rowCalendarNew.caltitle = arrDataCalendarCurrent(4)
+                        rowCalendarNew.caldetails = Replace(arrDataCalendarCurrent(5), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
+                        rowCalendarNew.calleadlink = arrDataCalendarCurrent(6)
+                        rowCalendarNew.calremindnum = arrDataCalendarCurrent(7)
+                        rowCalendarNew.calremindtnumtype = arrDataCalendarCurrent(8)
 
-                    ' loop through arrDataCalendarCurrent() and remove all missing data
-                    For intDataCalendar = 0 To UBound(arrDataCalendarCurrent) - 1
-                        If IsDBNull(arrDataCalendarCurrent(intDataCalendar)) Then
-                            arrDataCalendarCurrent(intDataCalendar) = ""
-                        End If
-                    Next intDataCalendar
+                        ' now we can add the row to the Calendar table
+                        EdbDataSet.calendar.Rows.Add(rowCalendarNew)
 
-                    ' add the calendar values to a new row in the Calendar table
-                    ' first we need to create a new row
-                    Dim rowCalendarNew As edbDataSet.calendarRow
-                    ' Calendar rows use the same "[**]" column separator as leads and need 9
-                    ' fields, indexes 0 to 8.
-                    rowCalendarNew = EdbDataSet.calendar.NewcalendarRow()
+                    Next intRowNumber
 
-                    ' then we can assign values to that row's fields (columns)
-                    rowCalendarNew.caltype = arrDataCalendarCurrent(0)
-                    ' Field order must match the order the backup was written in. The columns are
-                    ' assigned by position only.
-                    rowCalendarNew.caldatedue = arrDataCalendarCurrent(1)
-                    rowCalendarNew.caldateremind = arrDataCalendarCurrent(2)
-                    rowCalendarNew.calremind = arrDataCalendarCurrent(3)
-                    rowCalendarNew.caltitle = arrDataCalendarCurrent(4)
-                    rowCalendarNew.caldetails = Replace(arrDataCalendarCurrent(5), "{CRLF}", vbCrLf, 1, -1, CompareMethod.Binary)
-                    rowCalendarNew.calleadlink = arrDataCalendarCurrent(6)
-                    rowCalendarNew.calremindnum = arrDataCalendarCurrent(7)
-                    rowCalendarNew.calremindtnumtype = arrDataCalendarCurrent(8)
+                    '***START - Website List
 
-                    ' now we can add the row to the Calendar table
-                    EdbDataSet.calendar.Rows.Add(rowCalendarNew)
+                    ' next, split all website data into each row of data
+                    arrDataWebsites = Split(arrData(2), vbCrLf)
 
-                Next intRowNumber
+                    ' then, for each row in arrDataWebsites()
+                    For intRowNumber = 0 To UBound(arrDataWebsites) - 1
 
-                ' update the Calendar table
-                CalendarTableAdapter.Update(EdbDataSet)
+                        ' split each row in arrDataWebsites() into individual website table columns
+                        arrDataWebsitesCurrent = Split(arrDataWebsites(intRowNumber), strSeperatorLeads)
 
-                '***START - Website List
+                        ' loop through arrDataWebsitesCurrent() and remove all missing data
+                        For intDataWebsite = 0 To UBound(arrDataWebsitesCurrent) - 1
+                            If IsDBNull(arrDataWebsitesCurrent(intDataWebsite)) Then
+                                arrDataWebsitesCurrent(intDataWebsite) = ""
+                            End If
+                        Next intDataWebsite
 
-                ' next, split all website data into each row of data
-                arrDataWebsites = Split(arrData(2), vbCrLf)
+                        ' add the website values to a new row in the Job Websites table
+                        ' first we need to create a new row
+                        Dim rowWebsitesNew As edbDataSet.jobwebsitesRow
+                        ' A website row needs 4 "[**]"-separated fields, indexes 0 to 3.
+                        rowWebsitesNew = EdbDataSet.jobwebsites.NewjobwebsitesRow()
 
-                ' then, for each row in arrDataWebsites()
-                For intRowNumber = 0 To UBound(arrDataWebsites) - 1
+                        ' then we can assign values to that row's fields (columns)
+                        rowWebsitesNew.sitename = arrDataWebsitesCurrent(0)
+                        rowWebsitesNew.siteurl = arrDataWebsitesCurrent(1)
+                        rowWebsitesNew.sitedefault = arrDataWebsitesCurrent(2)
+                        rowWebsitesNew.siteenabled = arrDataWebsitesCurrent(3)
 
-                    ' split each row in arrDataWebsites() into individual website table columns
-                    arrDataWebsitesCurrent = Split(arrDataWebsites(intRowNumber), strSeperatorLeads)
+                        ' now we can add the row to the Job Websites table
+                        EdbDataSet.jobwebsites.Rows.Add(rowWebsitesNew)
 
-                    ' loop through arrDataWebsitesCurrent() and remove all missing data
-                    For intDataWebsite = 0 To UBound(arrDataWebsitesCurrent) - 1
-                        If IsDBNull(arrDataWebsitesCurrent(intDataWebsite)) Then
-                            arrDataWebsitesCurrent(intDataWebsite) = ""
-                        End If
-                    Next intDataWebsite
+                    Next intRowNumber
 
-                    ' add the website values to a new row in the Job Websites table
-                    ' first we need to create a new row
-                    Dim rowWebsitesNew As edbDataSet.jobwebsitesRow
-                    ' A website row needs 4 "[**]"-separated fields, indexes 0 to 3.
-                    rowWebsitesNew = EdbDataSet.jobwebsites.NewjobwebsitesRow()
-
-                    ' then we can assign values to that row's fields (columns)
-                    rowWebsitesNew.sitename = arrDataWebsitesCurrent(0)
-                    rowWebsitesNew.siteurl = arrDataWebsitesCurrent(1)
-                    rowWebsitesNew.sitedefault = arrDataWebsitesCurrent(2)
-                    rowWebsitesNew.siteenabled = arrDataWebsitesCurrent(3)
-
-                    ' now we can add the row to the Job Websites table
-                    EdbDataSet.jobwebsites.Rows.Add(rowWebsitesNew)
-
-                Next intRowNumber
-
-                ' update the Job Websites table
-                JobwebsitesTableAdapter.Update(EdbDataSet)
-
-                ' refresh the listview
-                Build_lvMain(strView)
+                    ' save the restored Leads, Calendar and Job Websites tables
+                    LeadsTableAdapter.Update(EdbDataSet)
+                    CalendarTableAdapter.Update(EdbDataSet)
+                    JobwebsitesTableAdapter.Update(EdbDataSet)
+                Catch ex As Exception
+                    MessageBox.Show("The backup file could not be restored." & vbNewLine & vbNewLine & ex.Message, strWindowTitle & " - Restore Data from Backup", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
             End If
         End If
+
+        ' refresh all data in the grid, which also drops what was not saved: the deletions and
+        ' the rows of a restore that did not finish
+        RefreshAllData()
+
+        ' refresh the listview
+        Build_lvMain(strView)
 
         ' assign a value to the maintenance variable
         blnMaintenance = False

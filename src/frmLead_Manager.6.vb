@@ -161,6 +161,14 @@ Partial Public Class frmLead_Manager
         frmPrint.RichTextBoxPrintCtrl1.SelectionFont = MyHeaderFont
         frmPrint.RichTextBoxPrintCtrl1.SelectionColor = Color.Maroon
 
+        frmPrint.RichTextBoxPrintCtrl1.SelectionStart = frmPrint.RichTextBoxPrintCtrl1.Find("References:")
+        frmPrint.RichTextBoxPrintCtrl1.SelectionFont = MyHeaderFont
+        frmPrint.RichTextBoxPrintCtrl1.SelectionColor = Color.Maroon
+
+        frmPrint.RichTextBoxPrintCtrl1.SelectionStart = frmPrint.RichTextBoxPrintCtrl1.Find("Recommendations:")
+        frmPrint.RichTextBoxPrintCtrl1.SelectionFont = MyHeaderFont
+        frmPrint.RichTextBoxPrintCtrl1.SelectionColor = Color.Maroon
+
         frmPrint.RichTextBoxPrintCtrl1.SelectionStart = frmPrint.RichTextBoxPrintCtrl1.Find("Calendar Events:")
         frmPrint.RichTextBoxPrintCtrl1.SelectionFont = MyHeaderFont
         frmPrint.RichTextBoxPrintCtrl1.SelectionColor = Color.Maroon

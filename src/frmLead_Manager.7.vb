@@ -201,6 +201,8 @@ Partial Public Class frmLead_Manager
 
         Next
 
+        ThePrintForm.Dispose()
+
     End Sub
 
     ''' <summary>

@@ -35,9 +35,11 @@ Public Class frmPrintCalendarEntries
             Next
 
             ' With no leads the arrays are never allocated, so UBound on them would fail. The flag
-            ' lets callers skip the lookup.
+            ' lets callers skip the lookup; it is set anew each time, as the form is shown again.
             If count = 0 Then
                 blnNoLeads = True
+            Else
+                blnNoLeads = False
             End If
 
         End With
@@ -46,7 +48,8 @@ Public Class frmPrintCalendarEntries
     Private Sub frmPrintCalendarEntries_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = frmLead_Manager.strWindowTitle + " - Print Calendar Entries"
         BuildLeadsArray()
-        ' The main form stays disabled until Cancel or the end of btnPrint_Click re-enables it.
+        ' The main form stays disabled until Cancel, the end of btnPrint_Click or any other close
+        ' re-enables it.
         frmLead_Manager.Enabled = False
         CalendarTableAdapter.Fill(EdbDataSet.calendar)
         TempID = frmLead_Manager.intselectedCalendarItem
@@ -60,6 +63,10 @@ Public Class frmPrintCalendarEntries
             radioPrintAllCalendarItems.Checked = True
 
         End If
+    End Sub
+
+    Private Sub frmPrintCalendarEntries_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        frmLead_Manager.Enabled = True
     End Sub
 
     Private Sub radioPrintSelectedCalendarEntry_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioPrintSelectedCalendarEntry.CheckedChanged
@@ -151,9 +158,9 @@ Public Class frmPrintCalendarEntries
             Dim leadLink As Integer = -1
             leadLink = EdbDataSet.calendar(index).calleadlink
 
-            ' A link of -1 means the entry has no lead. If the id is not among the loaded leads,
-            ' no "Linked to" line is written.
-            If leadLink > -1 Then
+            ' A link of -1, or any link while no leads are loaded, prints as not linked. If the id is
+            ' not among the loaded leads, no "Linked to" line is written.
+            If leadLink > -1 And blnNoLeads = False Then
                 Dim p As Integer
                 For p = 0 To UBound(tempIDArray) - 1
                     If tempIDArray(p) = leadLink Then
@@ -205,6 +212,8 @@ Public Class frmPrintCalendarEntries
                 tempLeadLink = tempRow.calleadlink
                 If blnNoLeads = False Then
                     If tempLeadLink > -1 Then
+                        ' Stays so when the id is not among the loaded leads.
+                        tempLead = "(Not Linked to any Job Lead)"
                         Dim p As Integer
                         For p = 0 To UBound(tempIDArray) - 1
                             If tempIDArray(p) = tempLeadLink Then
@@ -236,7 +245,7 @@ Public Class frmPrintCalendarEntries
                 If blnPrintBoth = True Then
                     ' The trailing colon keeps these subheadings distinct from the single-mode
                     ' titles searched for below.
-                    strToPrint = strToPrint + vbCrLf + vbCrLf + "Calendar Events:" + strLine
+                    strToPrint = strToPrint + vbCrLf + vbCrLf + "Calendar Events:" + vbCrLf + strLine
                 End If
 
                 If CalEventsCounter > 0 Then
@@ -249,7 +258,7 @@ Public Class frmPrintCalendarEntries
 
             If blnPrintToDo = True Then
                 If blnPrintBoth = True Then
-                    strToPrint = strToPrint + vbCrLf + vbCrLf + "To-Do List:" + strLine
+                    strToPrint = strToPrint + vbCrLf + vbCrLf + "To-Do List:" + vbCrLf + strLine
                 End If
                 If CalTasksCounter > 0 Then
                     strToPrint = strToPrint + vbCrLf + vbCrLf + tempLine2

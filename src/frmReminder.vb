@@ -160,21 +160,16 @@ Public Class frmReminder
     End Sub
 
     ''' <summary>
-    ''' Drops the seconds from the time but keeps the AM/PM marker. "3:07:45 PM" gives " PM" as the
-    ''' last three characters, and cutting six characters leaves "3:07", so the result is "3:07 PM".
-    ''' This relies on the long time ending in ":ss" plus a space and a two-letter designator.
+    ''' Drops the seconds from the time in the system's own short time format, which keeps the AM/PM
+    ''' marker where there is one: "3:07:45 PM" gives "3:07 PM", and "15:07:45" gives "15:07".
     ''' </summary>
     Public Function FixDateFormat(ByRef datOld As String) As Object
         Dim strNewDate As String = ""
-        Dim strAmPm As String
         Dim strDate As String = ""
         Dim strTime As String = ""
-        strAmPm = ""
         strDate = FormatDateTime(CDate(datOld), DateFormat.ShortDate).ToString
-        strTime = FormatDateTime(CDate(datOld), DateFormat.LongTime).ToString
-        strAmPm = Strings.Right(strTime, 3)
-        strTime = Strings.Left(strTime, Len(strTime) - 6)
-        strNewDate = strDate & " " & strTime & strAmPm
+        strTime = CDate(datOld).ToShortTimeString
+        strNewDate = strDate & " " & strTime
         Return strNewDate
     End Function
 

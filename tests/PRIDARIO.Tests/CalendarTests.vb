@@ -107,6 +107,55 @@ Public Class CalendarTests
                 Assert.False(Manager.btnEditCalendarEntry.Enabled OrElse Manager.btnDeleteCalendarEntry.Enabled)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub EditedEntryPastItsDueTimeIsSavedWithoutItsReminder()
+        LeadManagerTests.StartLeadManager()
+        Run(Sub()
+                MenuAndCalendarTests.AddCalendarEntry(1, "Interview", Now.AddDays(-1), Now.AddDays(-2), 1, -1)
+                Manager.mnuViewCalendar.PerformClick()
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                SelectItem(Manager.lvEvents, "Interview")
+                Manager.btnEditCalendarEntry.PerformClick()
+                Assert.False(Entry.CheckBoxNotify.Checked)
+                Entry.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal(CByte(0), Saved().Single().calremind)
+    End Sub
+
+    <Fact>
+    Public Sub EditSavedWithoutTitleThenCancelledChangesNothing()
+        LeadManagerTests.StartLeadManager()
+        Answer(DialogResult.OK) ' no title
+        Answer(DialogResult.Yes) ' delete the other entry, which saves the calendar table
+        Run(Sub()
+                MenuAndCalendarTests.AddCalendarEntry(0, "Call recruiter", Now.AddDays(1), New Date(9000, 12, 31), 0, -1)
+                MenuAndCalendarTests.AddCalendarEntry(0, "Update resume", Now.AddDays(2), New Date(9000, 12, 31), 0, -1)
+                Manager.mnuViewCalendar.PerformClick()
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                SelectItem(Manager.lvToDo, "Call recruiter")
+                Manager.btnEditCalendarEntry.PerformClick()
+                Entry.RadioEvent.Checked = True
+                Entry.tbTitle.Text = ""
+                Entry.btnSave.PerformClick()
+                Entry.btnCancel.PerformClick()
+                SelectItem(Manager.lvToDo, "Update resume")
+                Manager.btnDeleteCalendarEntry.PerformClick()
+            End Sub)
+        Assert.Equal(CByte(0), Saved().Single().caltype)
+    End Sub
+
+    <Fact>
+    Public Sub EntryClosedWithTheCloseBoxLetsRemindersPopUp()
+        LeadManagerTests.StartLeadManager()
+        Run(Sub()
+                MenuAndCalendarTests.AddCalendarEntry(1, "Interview", Now.AddHours(1), Now.AddMinutes(-1), 1, -1)
+                Manager.mnuFileNewCalendarEntry.PerformClick()
+                Entry.Close()
+                MenuAndCalendarTests.WaitForReminder().btnDismiss.PerformClick()
+            End Sub)
+    End Sub
+
     Private Shared Function Titles(list As ListView) As String()
         Return list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function

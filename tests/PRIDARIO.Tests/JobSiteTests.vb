@@ -47,18 +47,22 @@ Public Class JobSiteTests
         AnswerEditor("Beta Jobs", "http://beta.example")
         AnswerEditor("Gamma Jobs", "http://gamma.example")
         AnswerEditor("Beta Jobs", "http://beta.example/search")
+        AnswerEditor("Alpha Jobs", "http://alpha.example/jobs")
         Answer(DialogResult.Yes) ' delete
         Run(Sub()
                 OpenConfig()
                 Config.btnAdd.PerformClick()
                 Config.btnAdd.PerformClick()
                 Config.btnAdd.PerformClick()
-                Site("Beta Jobs").Selected = True
-                Config.btnEdit.PerformClick()
                 Site("Alpha Jobs").Selected = True
                 Config.btnDefault.PerformClick()
                 Assert.Equal("Alpha Jobs (Default)", Site("Alpha Jobs").Text)
                 Site("Beta Jobs").Checked = False
+                ' Edits of a disabled site and of the default keep those settings.
+                Site("Beta Jobs").Selected = True
+                Config.btnEdit.PerformClick()
+                Site("Alpha Jobs").Selected = True
+                Config.btnEdit.PerformClick()
                 Site("Gamma Jobs").Selected = True
                 Config.btnDelete.PerformClick()
                 Assert.Equal(2, Config.lvSearchSites.Items.Count)
@@ -67,6 +71,7 @@ Public Class JobSiteTests
                 Assert.Equal("Alpha Jobs", Browser.comboSites.Text)
             End Sub)
         Assert.Equal(CByte(1), Saved("Alpha Jobs").sitedefault)
+        Assert.Equal("http://alpha.example/jobs", Saved("Alpha Jobs").siteurl)
         Assert.Equal("http://beta.example/search", Saved("Beta Jobs").siteurl)
         Assert.Equal(CByte(0), Saved("Beta Jobs").siteenabled)
         Assert.Null(Saved("Gamma Jobs"))

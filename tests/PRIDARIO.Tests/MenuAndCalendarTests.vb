@@ -57,6 +57,31 @@ Public Class MenuAndCalendarTests
     End Sub
 
     <Fact>
+    Public Sub RestoreCancelledOrFromABrokenBackupKeepsTheData()
+        LeadManagerTests.StartLeadManager()
+        Dim broken = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".bridedor")
+        File.WriteAllText(broken, "Engineer[**]About Engineer" & vbCrLf)
+        Run(Sub()
+                AddLead("Engineer")
+                AddCalendarEntry(1, "Interview", Now.AddDays(2), New Date(9000, 12, 31), 0, -1)
+            End Sub)
+        Dim before = Snapshot()
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.Cancel) ' the file dialog
+        Answer(DialogResult.Yes)
+        AnswerFile(broken)
+        Answer(DialogResult.OK) ' the backup could not be restored
+        Run(Sub()
+                Manager.mnuDatabaseRestore.PerformClick()
+                Manager.mnuDatabaseRestore.PerformClick()
+                Assert.False(Manager.blnMaintenance)
+                Assert.Same(Cursors.Arrow, Manager.Cursor)
+                Assert.Equal(1, Manager.lvMain.Items.Count)
+            End Sub)
+        Assert.Equal(before, Snapshot())
+    End Sub
+
+    <Fact>
     Public Sub SelectedToDoItemOpensForEditing()
         LeadManagerTests.StartLeadManager()
         Run(Sub()
@@ -135,7 +160,7 @@ Public Class MenuAndCalendarTests
     End Sub
 
     ''' <summary>Lets Timer1 run until a reminder pops up and returns it.</summary>
-    Private Shared Function WaitForReminder() As frmReminder
+    Friend Shared Function WaitForReminder() As frmReminder
         Manager.Timer1.Enabled = True
         Dim until = Now.AddSeconds(10)
         Do While Now < until
@@ -170,6 +195,28 @@ Public Class MenuAndCalendarTests
         Assert.Equal("(Snoozing) Interview", Entry().caltitle)
         Assert.Equal(CByte(1), Entry().calremind)
         Assert.InRange(Entry().caldateremind, Now.AddMinutes(3), Now.AddMinutes(6))
+    End Sub
+
+    <Fact>
+    Public Sub TwentyFourHourClockKeepsTheMinutesOfSnoozeAndNewEntryTimes()
+        LeadManagerTests.StartLeadManager()
+        Dim snoozed As Date
+        Run(Sub()
+                Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                Try
+                    AddCalendarEntry(1, "Interview", Now.AddHours(1), Now.AddMinutes(-1), 1, -1)
+                    Dim reminder = WaitForReminder()
+                    snoozed = Now
+                    reminder.btnSnooze.PerformClick()
+                    Manager.mnuFileNewCalendarEntry.PerformClick()
+                    Assert.InRange(PRIDARIO.My.MyProject.Forms.frmCalendarEntry.DateTimePickerDate.Value, snoozed.AddMinutes(59), Now.AddHours(1))
+                    PRIDARIO.My.MyProject.Forms.frmCalendarEntry.btnCancel.PerformClick()
+                Finally
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
+                End Try
+            End Sub)
+        Assert.InRange(Entry().caldateremind, snoozed.AddMinutes(4), snoozed.AddSeconds(305))
     End Sub
 
     <Fact>

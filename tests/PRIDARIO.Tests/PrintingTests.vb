@@ -71,6 +71,17 @@ Public Class PrintingTests
         Assert.Single(jobs, Function(t) t.Contains("Second Lead") AndAlso Not t.Contains("First Lead"))
     End Sub
 
+    ''' <summary>Prints the calendar from File > Print in the mode that choose picks.</summary>
+    Private Shared Sub PrintCalendar(choose As Func(Of frmPrintCalendarEntries, RadioButton))
+        Answer(Sub(f)
+                   Dim dialog = DirectCast(f, frmPrintCalendarEntries)
+                   choose(dialog).Checked = True
+                   dialog.BeginInvoke(CType(Sub() dialog.btnPrint.PerformClick(), MethodInvoker))
+               End Sub)
+        Answer(DialogResult.OK)
+        Run(Sub() Manager.mnuFilePrint.PerformClick())
+    End Sub
+
     <Fact>
     Public Sub EachCalendarPrintModePrintsItsEntries()
         LeadManagerTests.StartLeadManager()
@@ -81,29 +92,47 @@ Public Class PrintingTests
                 Manager.mnuViewCalendar.PerformClick()
                 Manager.comboCalendarView.Text = "All Calendar Entries"
             End Sub)
-        Dim printMode = Sub(choose As Func(Of frmPrintCalendarEntries, RadioButton))
-                            Answer(Sub(f)
-                                       Dim dialog = DirectCast(f, frmPrintCalendarEntries)
-                                       choose(dialog).Checked = True
-                                       dialog.BeginInvoke(CType(Sub() dialog.btnPrint.PerformClick(), MethodInvoker))
-                                   End Sub)
-                            Answer(DialogResult.OK)
-                            Run(Sub() Manager.mnuFilePrint.PerformClick())
-                        End Sub
-        printMode(Function(d) d.radioPrintTODOListOnly)
-        printMode(Function(d) d.radioPrintRemindersOnly)
-        printMode(Function(d) d.radioPrintAllCalendarItems)
+        PrintCalendar(Function(d) d.radioPrintTODOListOnly)
+        PrintCalendar(Function(d) d.radioPrintRemindersOnly)
+        PrintCalendar(Function(d) d.radioPrintAllCalendarItems)
         Run(Sub()
                 Manager.lvEvents.Items(0).Focused = True
                 Manager.lvEvents.Items(0).Selected = True
             End Sub)
-        printMode(Function(d) d.radioPrintSelectedCalendarEntry)
+        PrintCalendar(Function(d) d.radioPrintSelectedCalendarEntry)
 
         Dim jobs = Printed(4)
         Assert.Contains("Update resume", jobs(0)) : Assert.DoesNotContain("Career fair", jobs(0))
         Assert.Contains("Career fair", jobs(1)) : Assert.DoesNotContain("Update resume", jobs(1))
         Assert.Contains("Career fair", jobs(2)) : Assert.Contains("Update resume", jobs(2))
         Assert.Contains("Career fair", jobs(3)) : Assert.DoesNotContain("Update resume", jobs(3))
+    End Sub
+
+    <Fact>
+    Public Sub CalendarPrintsNameOnlyTheLeadThatAnEntryLinksTo()
+        ' A link may name a lead that is not there, as after a restore, which gives leads new ids.
+        LeadManagerTests.StartLeadManager()
+        ClearPrinted()
+        Run(Sub()
+                MenuAndCalendarTests.AddCalendarEntry(1, "Career fair", Now.AddDays(1), New Date(9000, 12, 31), 0, 7)
+                Manager.mnuViewCalendar.PerformClick()
+                Manager.comboCalendarView.Text = "All Calendar Entries"
+                Manager.lvEvents.Items(0).Focused = True
+                Manager.lvEvents.Items(0).Selected = True
+            End Sub)
+        PrintCalendar(Function(d) d.radioPrintSelectedCalendarEntry)
+        Assert.Matches("Career fair[\s\S]*Linked to:\s+\(Not Linked to any Job Lead\)", Printed(1)(0))
+
+        ClearPrinted()
+        Run(Sub()
+                Dim id = MenuAndCalendarTests.AddLead("Engineer")
+                MenuAndCalendarTests.AddCalendarEntry(1, "Panel interview", Now.AddDays(2), New Date(9000, 12, 31), 0, id)
+                MenuAndCalendarTests.AddCalendarEntry(1, "Offer talk", Now.AddDays(3), New Date(9000, 12, 31), 0, id + 1)
+            End Sub)
+        PrintCalendar(Function(d) d.radioPrintAllCalendarItems)
+        Dim text = Printed(1)(0)
+        Assert.Matches("Panel interview[\s\S]*Linked to:\s+Engineer", text)
+        Assert.Single(System.Text.RegularExpressions.Regex.Matches(text, "Linked to:\s+Engineer"))
     End Sub
 
     <Fact>
