@@ -47,7 +47,6 @@ Public Class frmCalendarEntry
         Dim row As Object
         Dim selectedRows() As DataRow
         Dim totalrows As Integer
-        Dim i As Integer
 
         tbl = frmLead_Manager.EdbDataSet.Tables("leads")
         ' The wildcard pattern selects the lead rows, and the order they come back in fixes the
@@ -510,7 +509,7 @@ Public Class frmCalendarEntry
         End If
     End Sub
 
-    Private Sub RadioReminder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioEvent.CheckedChanged
+    Private Sub RadioEvent_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioEvent.CheckedChanged
         If RadioEvent.Checked Then
             blnEvent = True
         Else
@@ -632,11 +631,8 @@ Public Class frmCalendarEntry
         '       "3/19/2010 7:30 PM"
 
         FixDateFormat = ""
-        Dim spacesFound As Integer
         Dim dateString As String = ""
         Dim tempTime As String = ""
-
-        spacesFound = 0
 
         '   FIRST PORTION
         dateString = FormatDateTime(CDate(datOld), DateFormat.ShortDate).ToString
@@ -687,7 +683,6 @@ Public Class frmCalendarEntry
                 '   REMOVE SECONDS COMPONENT
                 '       Get actual date set by User
                 dateToNotify = FormatDateTime(dateToNotify, DateFormat.ShortDate) & " " & FormatDateTime(dateToNotify, DateFormat.ShortTime)
-                dateToNotify = dateToNotify
             End If
         End If
 

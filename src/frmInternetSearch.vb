@@ -421,7 +421,7 @@ Public Class frmInternetSearch
         lblResumeDisplay.Text = "None"
     End Sub
 
-    Private Sub btnSelectCover_Click_1(sender As System.Object, e As System.EventArgs) Handles btnSelectCover.Click
+    Private Sub btnSelectCover_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectCover.Click
         Dim strFileName As String
 
         btnSaveLead.Enabled = True
@@ -504,7 +504,7 @@ Public Class frmInternetSearch
         If Not blnExistingLead Then btnClearLead.Enabled = True
     End Sub
 
-    Private Sub tbJobDescription_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbJobDetails.TextChanged
+    Private Sub tbJobDetails_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbJobDetails.TextChanged
         btnSaveLead.Enabled = True
         If Not blnExistingLead Then btnClearLead.Enabled = True
     End Sub

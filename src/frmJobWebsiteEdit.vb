@@ -12,7 +12,6 @@ Public Class frmJobWebsiteEdit
             tbWebsiteURL.Text = ""
         Else
             ' editing an existing entry, activate selected website item
-            Dim intselectedCalendarItem = frmLead_Manager.intselectedCalendarItem
             Dim intJobSearchSelectedItem = frmJobSearchConfig.intSelectedWebsite
             Dim intPosition As Integer
             ' Find returns -1 when no row has this siteid, and Item(-1) then throws.
@@ -56,11 +55,9 @@ Public Class frmJobWebsiteEdit
             websiteRow.siteenabled = 1
             frmLead_Manager.EdbDataSet.jobwebsites.Rows.Add(websiteRow)
         Else
-            Dim intselectedCalendarItem = frmLead_Manager.intselectedCalendarItem
             Dim intJobSearchSelectedItem = frmJobSearchConfig.intSelectedWebsite
             Dim intPosition As Integer
 
-            intPosition = 0
             intPosition = frmLead_Manager.JobwebsitesBindingSource.Find("siteid", intJobSearchSelectedItem)
             frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).sitename = tbFriendlyName.Text
             frmLead_Manager.EdbDataSet.jobwebsites.Item(intPosition).siteurl = tbWebsiteURL.Text

@@ -47,7 +47,7 @@ Partial Public Class frmLead_Manager
         intResponse = MessageBox.Show("This action will delete ALL current Job Leads, Calendar Entries, To-Do List Items " & vbNewLine & "and Job Search websites from the database, and will replace them with the data " & vbNewLine & "contained in the backup file." & vbNewLine & vbNewLine & "ALL current data will be lost. Do you want to continue?", strWindowTitle & " - Restore Data from Backup", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 
         ' if the user clicks on no
-        If intResponse = 7 Then
+        If intResponse = DialogResult.No Then
 
             ' show a message box
             MessageBox.Show("Restore Action Cancelled.", strWindowTitle & " - Restore Data from Backup Cancelled", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -123,8 +123,6 @@ Partial Public Class frmLead_Manager
                 Try
                     ' read the file contents
                     strDBBackup = My.Computer.FileSystem.ReadAllText(strFileToRestore)
-
-                    '# BEGIN NEW
 
                     Dim intRowNumber As Integer = 0
 

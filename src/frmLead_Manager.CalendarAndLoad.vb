@@ -14,7 +14,6 @@ Partial Public Class frmLead_Manager
         Dim dt As DataTable
         Dim drArray() As DataRow
         Dim blnFilterWhere As Boolean
-        Dim blnFilterLike As Boolean
         Dim intCalItemCount As Integer
         Dim intToDoItem As Integer
         Dim intEventItem As Integer
@@ -63,9 +62,8 @@ Partial Public Class frmLead_Manager
         intToDoItem = 0
         intEventItem = 0
         blnFilterWhere = False
-        blnFilterLike = False
-        Dim strdaTitle As String
-        Dim strdaType As String
+        Dim strDateDue As String
+        Dim strDateRemind As String
         'create item to process
         For Each dr In drArray
             ' An unrecognised filter name never sets the flag, so no rows are listed.
@@ -104,18 +102,18 @@ Partial Public Class frmLead_Manager
             End Select
             'any Filter criteria match?
             If blnFilterWhere = True Then
-                strdaTitle = ""
-                strdaType = ""
+                strDateDue = ""
+                strDateRemind = ""
                 'Determine ToDo or Event
                 If dr.caltype = 1 Then   'EVENT type
                     'ask if we are processing EVENT sortview list
                     If blnSortEvent = True Then
                         lvEvents.Items.Add(dr.caltitle)
-                        strdaTitle = dr.caldatedue   'get the Date Due value to build display string
-                        strdaTitle = FixDateFormat(strdaTitle)     'get the fully formatted date string
-                        strdaType = dr.caldateremind   'get the Reminder Date value to build display string
-                        strdaType = FixDateFormat(strdaType)     'get the fully formatted date string
-                        lvEvents.Items(intEventItem).SubItems.Add(strdaTitle)
+                        strDateDue = dr.caldatedue   'get the Date Due value to build display string
+                        strDateDue = FixDateFormat(strDateDue)     'get the fully formatted date string
+                        strDateRemind = dr.caldateremind   'get the Reminder Date value to build display string
+                        strDateRemind = FixDateFormat(strDateRemind)     'get the fully formatted date string
+                        lvEvents.Items(intEventItem).SubItems.Add(strDateDue)
                         ' Past items are dark grey, items due today are blue bold, and future
                         ' items are black regular.
                         If DateValue(dr.caldatedue) < DateValue(Now) Then   'past due
@@ -133,10 +131,10 @@ Partial Public Class frmLead_Manager
                         If dr.calremind = 2 Then
                             lvEvents.Items(intEventItem).SubItems.Add("(Dismissed)")
                             lvEvents.Items.Item(intEventItem).Font = New Font(lvEvents.Items.Item(intEventItem).Font, FontStyle.Regular)
-                        ElseIf strdaType = "12/31/9000 12:00 AM" Then
+                        ElseIf strDateRemind = "12/31/9000 12:00 AM" Then
                             lvEvents.Items(intEventItem).SubItems.Add("(None Set)")
                         Else
-                            lvEvents.Items(intEventItem).SubItems.Add(strdaType)
+                            lvEvents.Items(intEventItem).SubItems.Add(strDateRemind)
                         End If
                         'mark a snoozing reminder in Color
                         If Microsoft.VisualBasic.Left(dr.caltitle, 11) = "(Snoozing) " Then
@@ -151,11 +149,11 @@ Partial Public Class frmLead_Manager
                     'ask if we are processing TODO sortview list
                     If blnSortToDo = True Then
                         lvToDo.Items.Add(dr.caltitle)
-                        strdaTitle = dr.caldatedue   'get the Date Due value to build display string
-                        strdaTitle = FixDateFormat(strdaTitle)     'get the fully formatted date string
-                        strdaType = dr.caldateremind   'get the Reminder Date value to build display string
-                        strdaType = FixDateFormat(strdaType)     'get the fully formatted date string
-                        lvToDo.Items(intToDoItem).SubItems.Add(strdaTitle)
+                        strDateDue = dr.caldatedue   'get the Date Due value to build display string
+                        strDateDue = FixDateFormat(strDateDue)     'get the fully formatted date string
+                        strDateRemind = dr.caldateremind   'get the Reminder Date value to build display string
+                        strDateRemind = FixDateFormat(strDateRemind)     'get the fully formatted date string
+                        lvToDo.Items(intToDoItem).SubItems.Add(strDateDue)
                         If DateValue(dr.caldatedue) < DateValue(Now) Then   'past due
                             lvToDo.Items(intToDoItem).ForeColor = System.Drawing.Color.DarkGray
                             lvToDo.Items(intToDoItem).Font = New Font(lvToDo.Items.Item(intToDoItem).Font, FontStyle.Regular)
@@ -169,10 +167,10 @@ Partial Public Class frmLead_Manager
                         If dr.calremind = 2 Then
                             lvToDo.Items(intToDoItem).SubItems.Add("(Dismissed)")
                             lvToDo.Items.Item(intToDoItem).Font = New Font(lvToDo.Items.Item(intToDoItem).Font, FontStyle.Regular)
-                        ElseIf strdaType = "12/31/9000 12:00 AM" Then
+                        ElseIf strDateRemind = "12/31/9000 12:00 AM" Then
                             lvToDo.Items(intToDoItem).SubItems.Add("(None Set)")
                         Else
-                            lvToDo.Items(intToDoItem).SubItems.Add(strdaType)
+                            lvToDo.Items(intToDoItem).SubItems.Add(strDateRemind)
                         End If
                         'mark a snoozing reminder in Color
                         If Microsoft.VisualBasic.Left(dr.caltitle, 11) = "(Snoozing) " Then
@@ -190,7 +188,6 @@ Partial Public Class frmLead_Manager
             ' The Today and Next cases only ever set the flag to True, so it must be cleared after
             ' each row or one match would carry over to the rows that follow.
             blnFilterWhere = False   'reset flag to scan for next listing
-            blnFilterLike = False   'reset flag to scan for next listing
         Next
     End Sub
 
@@ -199,7 +196,6 @@ Partial Public Class frmLead_Manager
     ''' never written.
     ''' </summary>
     Private Function FixDateFormat(ByRef datOld As String) As Object
-        Dim sngCount As Integer
         Dim strColon As String
         Dim strNewDate As String
         Dim strOldDate As String
@@ -209,7 +205,6 @@ Partial Public Class frmLead_Manager
         strOldDate = ""
         strColon = ""
         strWork = ""
-        sngCount = 0
         strNewDate = FormatDateTime(CDate(datOld), DateFormat.ShortDate).ToString()
         strOldDate = FormatDateTime(CDate(datOld), DateFormat.LongTime).ToString
         strColon = Microsoft.VisualBasic.Right(strOldDate, 3)

@@ -456,11 +456,10 @@ Partial Public Class frmLead_Manager
             'similuates a root node
             'do nothing
         Else
-            ' 6 is the Yes result and 7 is No. The starting 7 is replaced by the answer.
-            Dim msgResult As Integer = 7
+            Dim msgResult As Integer = DialogResult.No
             msgResult = MessageBox.Show("Are you sure that you want to change the status of this lead to """ & target.Text & """?", strWindowTitle & " - Change Status", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            If msgResult = 6 Then
+            If msgResult = DialogResult.Yes Then
                 Dim intPositionRow = LeadsBindingSource.Find("id", intDragID)
                 EdbDataSet.leads(intPositionRow).status = target.Text
                 ' Only the date is stored as the modified time, not the time of day.
@@ -546,7 +545,7 @@ Partial Public Class frmLead_Manager
 
 #End Region
 
-    Private Sub btnSetReminder1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewCalendar.Click
+    Private Sub btnNewCalItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCalItem.Click
 
         ' Both flags are set before the entry form is shown.
         blnNewCalEntryFromLeadDetails = True
@@ -626,8 +625,8 @@ Partial Public Class frmLead_Manager
 
         Dim msgresult As Integer = MessageBox.Show("Are you sure that you want to DELETE this Calendar Entry?", "Confirm Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
-        ' Anything but Yes (6) cancels. Button2 makes No the default, so Enter does not delete.
-        If msgresult <> 6 Then
+        ' Anything but Yes cancels. Button2 makes No the default, so Enter does not delete.
+        If msgresult <> DialogResult.Yes Then
             Exit Sub
         End If
 

@@ -154,7 +154,7 @@ Partial Public Class frmLead_Manager
         Me.ColumnHeaderItem = New System.Windows.Forms.ColumnHeader
         Me.ColumnHeaderDateDue = New System.Windows.Forms.ColumnHeader
         Me.ColumnHeaderCalID = New System.Windows.Forms.ColumnHeader
-        Me.btnViewCalendar = New System.Windows.Forms.Button
+        Me.btnNewCalItem = New System.Windows.Forms.Button
         Me.btnViewWebpage = New System.Windows.Forms.Button
         Me.tbWebpage = New System.Windows.Forms.TextBox
         Me.tbJobDetails = New System.Windows.Forms.TextBox
@@ -1457,7 +1457,7 @@ Partial Public Class frmLead_Manager
         Me.GroupBox1.Controls.Add(Me.btnViewCalItem)
         Me.GroupBox1.Controls.Add(Me.Label12)
         Me.GroupBox1.Controls.Add(Me.lvCalItem)
-        Me.GroupBox1.Controls.Add(Me.btnViewCalendar)
+        Me.GroupBox1.Controls.Add(Me.btnNewCalItem)
         Me.GroupBox1.Controls.Add(Me.btnViewWebpage)
         Me.GroupBox1.Controls.Add(lblJobTitle)
         Me.GroupBox1.Controls.Add(Me.tbWebpage)
@@ -1525,17 +1525,17 @@ Partial Public Class frmLead_Manager
         '
         Me.ColumnHeaderCalID.Width = 0
         '
-        'btnViewCalendar
+        'btnNewCalItem
         '
-        Me.btnViewCalendar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnViewCalendar.BackColor = System.Drawing.SystemColors.Control
-        Me.btnViewCalendar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnViewCalendar.Location = New System.Drawing.Point(654, 11)
-        Me.btnViewCalendar.Name = "btnViewCalendar"
-        Me.btnViewCalendar.Size = New System.Drawing.Size(80, 23)
-        Me.btnViewCalendar.TabIndex = 0
-        Me.btnViewCalendar.Text = "New Item"
-        Me.btnViewCalendar.UseVisualStyleBackColor = True
+        Me.btnNewCalItem.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnNewCalItem.BackColor = System.Drawing.SystemColors.Control
+        Me.btnNewCalItem.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNewCalItem.Location = New System.Drawing.Point(654, 11)
+        Me.btnNewCalItem.Name = "btnNewCalItem"
+        Me.btnNewCalItem.Size = New System.Drawing.Size(80, 23)
+        Me.btnNewCalItem.TabIndex = 0
+        Me.btnNewCalItem.Text = "New Item"
+        Me.btnNewCalItem.UseVisualStyleBackColor = True
         '
         'btnViewWebpage
         '

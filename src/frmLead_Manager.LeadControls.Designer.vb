@@ -17,7 +17,7 @@ Partial Class frmLead_Manager
     Friend WithEvents btnManageFiles As System.Windows.Forms.Button
     Friend WithEvents btnSaveDetails As System.Windows.Forms.Button
     Friend WithEvents btnPrintLead As System.Windows.Forms.Button
-    Friend WithEvents btnViewCalendar As System.Windows.Forms.Button
+    Friend WithEvents btnNewCalItem As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnBack As System.Windows.Forms.Button
     Friend WithEvents tabLeads As System.Windows.Forms.TabPage

@@ -99,7 +99,7 @@ Partial Public Class frmLead_Manager
         UnLockLeadDetails()
         blnCreateNewLead = True
         btnDelete1.Enabled = False
-        btnViewCalendar.Enabled = False
+        btnNewCalItem.Enabled = False
 
         ValidateDetailsTab()
         TabControl1.SelectedTab = tabDetails

@@ -405,7 +405,7 @@ Partial Public Class frmLead_Manager
         Me.btnBack.Enabled = True
         Me.btnBack.Visible = True
         Me.btnPrintLead.Enabled = True
-        Me.btnViewCalendar.Enabled = True
+        Me.btnNewCalItem.Enabled = True
         Me.btnDelete1.Enabled = False
         blnEditMode = False
         blnDetailsFormUnLocked = False

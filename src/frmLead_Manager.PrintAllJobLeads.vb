@@ -32,7 +32,7 @@ Partial Public Class frmLead_Manager
         Dim leadcontacttitle As String, leadcontactemail As String, leadcontactphone As String, leadcontactphoneext As String
         Dim leadcontactfax As String, leadcontactfaxext As String, leadorgwebsite As String, leadnotes As String
         Dim leadstatus As String, leadresumepath As String, leadrecommendpath As String, leadreferencepath As String
-        Dim leadcoverpath As String, leadcalendartask As String, leadcalendartodo As String, Row As Object
+        Dim leadcoverpath As String, leadcalendarevents As String, leadcalendartodo As String, Row As Object
 
         ' Row is declared as Object, so members such as id, title and desc are resolved by late
         ' binding at run time on the row's own properties.
@@ -65,7 +65,7 @@ Partial Public Class frmLead_Manager
 
             ' Reset for each lead, or the previous lead's events and to-dos would carry into this
             ' printout.
-            leadcalendartask = ""
+            leadcalendarevents = ""
             leadcalendartodo = ""
 
             ' The extension is appended only when present, e.g. phone "555-0100" with ext "12"
@@ -84,7 +84,7 @@ Partial Public Class frmLead_Manager
                 ' Only caltype 1 is listed under Calendar Events; every other type goes under
                 ' To-Do List.
                 If CalRow.caltype = 1 Then
-                    leadcalendartask = leadcalendartask & "________________________________________________________________________________________" & vbCrLf & vbCrLf & _
+                    leadcalendarevents = leadcalendarevents & "________________________________________________________________________________________" & vbCrLf & vbCrLf & _
                                   "Event: " & vbTab & vbTab & CalRow.caltitle & vbCrLf & vbCrLf & _
                                   "Event Date: " & vbTab & CalRow.caldatedue.ToString & vbCrLf & vbCrLf & _
                                   "Details: " & vbTab & vbTab & CalRow.caldetails
@@ -122,7 +122,7 @@ Partial Public Class frmLead_Manager
                                                        "Facsimile:" & vbTab & leadcontactfax & vbCrLf & vbCrLf & vbCrLf & _
                                                        "Resume:" & vbCrLf & vbCrLf & leadresumepath & vbCrLf & vbCrLf & vbCrLf & _
                                                        "Cover Letter:" & vbCrLf & vbCrLf & leadcoverpath & vbCrLf & vbCrLf & vbCrLf & _
-                                                       "Calendar Events:" & vbCrLf & vbCrLf & leadcalendartask & vbCrLf & vbCrLf & vbCrLf & _
+                                                       "Calendar Events:" & vbCrLf & vbCrLf & leadcalendarevents & vbCrLf & vbCrLf & vbCrLf & _
                                                        "To-Do List:" & vbCrLf & vbCrLf & leadcalendartodo & vbCrLf & vbCrLf & vbCrLf & _
                                                        "Notes:" & vbCrLf & vbCrLf & leadnotes & vbCrLf & vbCrLf
 

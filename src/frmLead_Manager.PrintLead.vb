@@ -42,8 +42,8 @@ Partial Public Class frmLead_Manager
         Dim tmpReferences As String = lblReferencesDisplay.Text
         Dim tmpRecommendations As String = lblRecommendationsDisplay.Text
 
-        Dim EventFromEventsTable, TaskfromEventsTable As DataRow()
-        Dim Events, Tasks As DataTable
+        Dim EventFromEventsTable As DataRow()
+        Dim Events As DataTable
 
         ' An extension is appended only when one is given, e.g. "555-0100" and "12" become
         ' "555-0100<Tab>Ext. 12"; with no extension the number prints as it is.

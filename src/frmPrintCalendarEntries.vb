@@ -115,15 +115,14 @@ Public Class frmPrintCalendarEntries
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim footerBoldFont As New System.Drawing.Font(System.Drawing.FontFamily.GenericSerif, 10, System.Drawing.FontStyle.Regular)
-        Dim fsubtitle_2 As New System.Drawing.Font(System.Drawing.FontFamily.GenericSansSerif, 10, System.Drawing.FontStyle.Bold)
+        Dim normalFont As New System.Drawing.Font(System.Drawing.FontFamily.GenericSerif, 10, System.Drawing.FontStyle.Regular)
         Dim ftitle As New System.Drawing.Font(System.Drawing.FontFamily.GenericSansSerif, 20, System.Drawing.FontStyle.Bold)
         Dim fsubtitle_1 As New System.Drawing.Font(System.Drawing.FontFamily.GenericSansSerif, 16, System.Drawing.FontStyle.Bold)
 
         ' Resets font and colour left over from an earlier print, since the same print form is
         ' reused.
         frmPrint.RichTextBoxPrintCtrl1.SelectAll()
-        frmPrint.RichTextBoxPrintCtrl1.Font = footerBoldFont
+        frmPrint.RichTextBoxPrintCtrl1.Font = normalFont
         frmPrint.RichTextBoxPrintCtrl1.ForeColor = Color.Black
         frmPrint.RichTextBoxPrintCtrl1.Text = ""
 
@@ -197,11 +196,9 @@ Public Class frmPrintCalendarEntries
             Dim filter As String = "caltitle like '*'"
             Dim sort As String = "caldatedue"
             FoundRows = CalendarDataTable.Select(filter, sort)
-            Dim count As Integer = 0
             Dim tempLine1 As String = ""
             Dim tempLine2 As String = ""
             Dim tempLead As String = ""
-            count = Linq.Enumerable.Count(FoundRows)
 
             Dim CalEventsCounter As Integer = 0
             Dim CalTasksCounter As Integer = 0
