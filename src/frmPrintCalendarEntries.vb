@@ -207,22 +207,17 @@ Public Class frmPrintCalendarEntries
             For Each tempRow As Object In FoundRows
                 Dim tempLeadLink As Integer = -1
                 tempLeadLink = tempRow.calleadlink
-                If blnNoLeads = False Then
-                    If tempLeadLink > -1 Then
-                        ' Stays so when the id is not among the loaded leads.
-                        tempLead = "(Not Linked to any Job Lead)"
-                        Dim p As Integer
-                        For p = 0 To UBound(tempIDArray) - 1
-                            If tempIDArray(p) = tempLeadLink Then
-                                tempLead = tempTitleArray(p)
-                                Exit For
-                            End If
-                        Next
-                    Else
-                        tempLead = "(Not Linked to any Job Lead)"
-                    End If
-                Else
-                    tempLead = "(Not Linked to any Job Lead)"
+                ' Stays so for a link of -1, while no leads are loaded, or when the id is not among
+                ' the loaded leads.
+                tempLead = "(Not Linked to any Job Lead)"
+                If tempLeadLink > -1 And blnNoLeads = False Then
+                    Dim p As Integer
+                    For p = 0 To UBound(tempIDArray) - 1
+                        If tempIDArray(p) = tempLeadLink Then
+                            tempLead = tempTitleArray(p)
+                            Exit For
+                        End If
+                    Next
                 End If
 
                 Dim caltype As Object = tempRow.caltype
