@@ -24,8 +24,8 @@ Public Class frmCalendarEntry
     End Sub
 
     Private Sub frmCalendarEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' blnMaintenance stays True while this dialog is open. Save, Cancel, Delete and any other
-        ' close set it back to False.
+        ' blnMaintenance stays True while this dialog is open. FormClosed sets it back to False on
+        ' every close.
         frmLead_Manager.blnMaintenance = True
         Me.Text = frmLead_Manager.strWindowTitle & " - Calendar Entry"
         frmLead_Manager.blnSortEvent = False
@@ -461,7 +461,6 @@ Public Class frmCalendarEntry
             frmLead_Manager.btnViewCalItem.Enabled = False
         End If
 
-        frmLead_Manager.blnMaintenance = False
         Me.Close()
 
     End Sub
@@ -470,7 +469,6 @@ Public Class frmCalendarEntry
         '   RESTORE "EDIT" and "DELETE" BUTTONS
         frmLead_Manager.btnEditCalendarEntry.Enabled = frmLead_Manager.intselectedCalendarItem <> -1
         frmLead_Manager.btnDeleteCalendarEntry.Enabled = frmLead_Manager.intselectedCalendarItem <> -1
-        frmLead_Manager.blnMaintenance = False
         Me.Close()
     End Sub
 
@@ -504,7 +502,6 @@ Public Class frmCalendarEntry
                 frmLead_Manager.btnViewCalItem.Enabled = False
             End If
 
-            frmLead_Manager.blnMaintenance = False
             Me.Close()
         End If
     End Sub
