@@ -12,7 +12,7 @@ Public Class CalendarTests
         Return New calendarTableAdapter().GetData()
     End Function
 
-    Private Shared Sub SelectItem(list As ListView, text As String)
+    Friend Shared Sub SelectItem(list As ListView, text As String)
         Dim item = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
         item.Focused = True
         item.Selected = True
@@ -156,7 +156,7 @@ Public Class CalendarTests
             End Sub)
     End Sub
 
-    Private Shared Function Titles(list As ListView) As String()
+    Friend Shared Function Titles(list As ListView) As String()
         Return list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function
 

@@ -116,7 +116,7 @@ Public Class LeadManagerTests
     End Sub
 
     Private Shared Function ListedTitles() As String()
-        Return Manager.lvMain.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+        Return CalendarTests.Titles(Manager.lvMain)
     End Function
 
     Private Shared Function StatusNode(status As String) As TreeNode

@@ -95,10 +95,7 @@ Public Class PrintingTests
         PrintCalendar(Function(d) d.radioPrintTODOListOnly)
         PrintCalendar(Function(d) d.radioPrintRemindersOnly)
         PrintCalendar(Function(d) d.radioPrintAllCalendarItems)
-        Run(Sub()
-                Manager.lvEvents.Items(0).Focused = True
-                Manager.lvEvents.Items(0).Selected = True
-            End Sub)
+        Run(Sub() CalendarTests.SelectItem(Manager.lvEvents, "Career fair"))
         PrintCalendar(Function(d) d.radioPrintSelectedCalendarEntry)
 
         Dim jobs = Printed(4)
@@ -117,8 +114,7 @@ Public Class PrintingTests
                 MenuAndCalendarTests.AddCalendarEntry(1, "Career fair", Now.AddDays(1), New Date(9000, 12, 31), 0, 7)
                 Manager.mnuViewCalendar.PerformClick()
                 Manager.comboCalendarView.Text = "All Calendar Entries"
-                Manager.lvEvents.Items(0).Focused = True
-                Manager.lvEvents.Items(0).Selected = True
+                CalendarTests.SelectItem(Manager.lvEvents, "Career fair")
             End Sub)
         PrintCalendar(Function(d) d.radioPrintSelectedCalendarEntry)
         Assert.Matches("Career fair[\s\S]*Linked to:\s+\(Not Linked to any Job Lead\)", Printed(1)(0))
