@@ -126,10 +126,6 @@ Partial Public Class frmLead_Manager
 
                     Dim intRowNumber As Integer = 0
 
-                    Dim strLeadTitle As String = ""
-                    Dim strLeadDesc As String = ""
-                    Dim strLeadJobSite As String = ""
-
                     ' now, we can split the data back into arrays
                     ' first, split data into leads, calendar, and websites
                     ' [0] Leads
